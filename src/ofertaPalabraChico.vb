@@ -1,0 +1,5 @@
+''' <summary>
+''' Prints one tag per productoslista row whose IdLista equals parameter1.
+''' </summary>
+Public Class ofertaPalabraChico
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class papelcontinuo_8x50
+
+End Class

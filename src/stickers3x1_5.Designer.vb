@@ -1,0 +1,257 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class stickers3x1_5
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'XtraReport overrides dispose method to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the DevExpress Report Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents detailBand1 As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents panel1 As DevExpress.XtraReports.UI.XRPanel
+    Friend WithEvents label1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents barCode1 As DevExpress.XtraReports.UI.XRBarCode
+    Friend WithEvents topMarginBand1 As DevExpress.XtraReports.UI.TopMarginBand
+
+    'NOTE: The following procedure is required by the DevExpress Report Designer
+    'It can be modified using the DevExpress Report Designer.  
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        components = New System.ComponentModel.Container()
+        Dim Access97ConnectionParameters1 As DevExpress.DataAccess.ConnectionParameters.Access97ConnectionParameters = New DevExpress.DataAccess.ConnectionParameters.Access97ConnectionParameters()
+        Dim SelectQuery1 As DevExpress.DataAccess.Sql.SelectQuery = New DevExpress.DataAccess.Sql.SelectQuery()
+        Dim Column1 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression1 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Table1 As DevExpress.DataAccess.Sql.Table = New DevExpress.DataAccess.Sql.Table()
+        Dim Column2 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression2 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column3 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression3 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column4 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression4 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column5 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression5 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column6 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression6 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column7 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression7 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column8 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression8 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column9 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression9 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim Column10 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim ColumnExpression10 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim QueryParameter1 As DevExpress.DataAccess.Sql.QueryParameter = New DevExpress.DataAccess.Sql.QueryParameter()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(stickers3x1_5))
+        Dim Code128Generator1 As DevExpress.XtraPrinting.BarCode.Code128Generator = New DevExpress.XtraPrinting.BarCode.Code128Generator()
+        Dim DynamicListLookUpSettings1 As DevExpress.XtraReports.Parameters.DynamicListLookUpSettings = New DevExpress.XtraReports.Parameters.DynamicListLookUpSettings()
+        Me.sqlDataSource1 = New DevExpress.DataAccess.Sql.SqlDataSource(Me.components)
+        Me.detailBand1 = New DevExpress.XtraReports.UI.DetailBand()
+        Me.panel1 = New DevExpress.XtraReports.UI.XRPanel()
+        Me.label1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.barCode1 = New DevExpress.XtraReports.UI.XRBarCode()
+        Me.topMarginBand1 = New DevExpress.XtraReports.UI.TopMarginBand()
+        Me.parameter1 = New DevExpress.XtraReports.Parameters.Parameter()
+        Me.bottomMarginBand1 = New DevExpress.XtraReports.UI.BottomMarginBand()
+        Me.ProductosDataSet1 = New Mis_Etiquetas.productosDataSet()
+        Me.ProductoslistaTableAdapter = New Mis_Etiquetas.productosDataSetTableAdapters.productoslistaTableAdapter()
+        Me.decimal_param = New DevExpress.XtraReports.Parameters.Parameter()
+        CType(Me.ProductosDataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'sqlDataSource1
+        '
+        Me.sqlDataSource1.ConnectionName = "|DataDirectory|\productos.mdb"
+        Access97ConnectionParameters1.FileName = "|DataDirectory|\productos.mdb"
+        Me.sqlDataSource1.ConnectionParameters = Access97ConnectionParameters1
+        Me.sqlDataSource1.Name = "sqlDataSource1"
+        ColumnExpression1.ColumnName = "IdItem"
+        Table1.Name = "productoslista"
+        ColumnExpression1.Table = Table1
+        Column1.Expression = ColumnExpression1
+        ColumnExpression2.ColumnName = "IdLista"
+        ColumnExpression2.Table = Table1
+        Column2.Expression = ColumnExpression2
+        ColumnExpression3.ColumnName = "cod_barras"
+        ColumnExpression3.Table = Table1
+        Column3.Expression = ColumnExpression3
+        ColumnExpression4.ColumnName = "descripcion"
+        ColumnExpression4.Table = Table1
+        Column4.Expression = ColumnExpression4
+        ColumnExpression5.ColumnName = "precio"
+        ColumnExpression5.Table = Table1
+        Column5.Expression = ColumnExpression5
+        ColumnExpression6.ColumnName = "rubro"
+        ColumnExpression6.Table = Table1
+        Column6.Expression = ColumnExpression6
+        ColumnExpression7.ColumnName = "subrubro"
+        ColumnExpression7.Table = Table1
+        Column7.Expression = ColumnExpression7
+        ColumnExpression8.ColumnName = "texto_especial"
+        ColumnExpression8.Table = Table1
+        Column8.Expression = ColumnExpression8
+        ColumnExpression9.ColumnName = "ruta_imagen"
+        ColumnExpression9.Table = Table1
+        Column9.Expression = ColumnExpression9
+        ColumnExpression10.ColumnName = "ruta_cobarras"
+        ColumnExpression10.Table = Table1
+        Column10.Expression = ColumnExpression10
+        SelectQuery1.Columns.Add(Column1)
+        SelectQuery1.Columns.Add(Column2)
+        SelectQuery1.Columns.Add(Column3)
+        SelectQuery1.Columns.Add(Column4)
+        SelectQuery1.Columns.Add(Column5)
+        SelectQuery1.Columns.Add(Column6)
+        SelectQuery1.Columns.Add(Column7)
+        SelectQuery1.Columns.Add(Column8)
+        SelectQuery1.Columns.Add(Column9)
+        SelectQuery1.Columns.Add(Column10)
+        SelectQuery1.FilterString = "StartsWith([productoslista.IdLista], ?parameter1)"
+        SelectQuery1.GroupFilterString = ""
+        SelectQuery1.Name = "productoslista"
+        QueryParameter1.Name = "parameter1"
+        QueryParameter1.Type = GetType(DevExpress.DataAccess.Expression)
+        QueryParameter1.Value = New DevExpress.DataAccess.Expression("[Parameters.parameter1]", GetType(Integer))
+        SelectQuery1.Parameters.AddRange(New DevExpress.DataAccess.Sql.QueryParameter() {QueryParameter1})
+        SelectQuery1.Tables.Add(Table1)
+        Me.sqlDataSource1.Queries.AddRange(New DevExpress.DataAccess.Sql.SqlQuery() {SelectQuery1})
+        Me.sqlDataSource1.ResultSchemaSerializable = resources.GetString("sqlDataSource1.ResultSchemaSerializable")
+        '
+        'detailBand1
+        '
+        Me.detailBand1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.panel1})
+        Me.detailBand1.Dpi = 254.0!
+        Me.detailBand1.Font = New DevExpress.Drawing.DXFont("Times New Roman", 9.0!, DevExpress.Drawing.DXFontStyle.Regular, DevExpress.Drawing.DXGraphicsUnit.Point, New DevExpress.Drawing.DXFontAdditionalProperty() {New DevExpress.Drawing.DXFontAdditionalProperty("GdiCharSet", CType(0, Byte))})
+        Me.detailBand1.HeightF = 170.0!
+        Me.detailBand1.MultiColumn.ColumnSpacing = 20.0!
+        Me.detailBand1.MultiColumn.ColumnWidth = 300.0!
+        Me.detailBand1.MultiColumn.Layout = DevExpress.XtraPrinting.ColumnLayout.AcrossThenDown
+        Me.detailBand1.MultiColumn.Mode = DevExpress.XtraReports.UI.MultiColumnMode.UseColumnWidth
+        Me.detailBand1.Name = "detailBand1"
+        Me.detailBand1.SnapLinePadding = New DevExpress.XtraPrinting.PaddingInfo(25, 26, 25, 25, 254.0!)
+        Me.detailBand1.StylePriority.UseFont = False
+        '
+        'panel1
+        '
+        Me.panel1.Borders = DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top Or DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.panel1.CanGrow = False
+        Me.panel1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.label1, Me.barCode1})
+        Me.panel1.Dpi = 254.0!
+        Me.panel1.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
+        Me.panel1.Name = "panel1"
+        Me.panel1.SizeF = New System.Drawing.SizeF(300.0!, 150.0!)
+        '
+        'label1
+        '
+        Me.label1.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.label1.Dpi = 254.0!
+        Me.label1.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatS" &
+                    "tring('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label1.Font = New DevExpress.Drawing.DXFont("Times New Roman", 9.75!, DevExpress.Drawing.DXFontStyle.Bold, DevExpress.Drawing.DXGraphicsUnit.Point, New DevExpress.Drawing.DXFontAdditionalProperty() {New DevExpress.Drawing.DXFontAdditionalProperty("GdiCharSet", CType(0, Byte))})
+        Me.label1.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 99.5175!)
+        Me.label1.Name = "label1"
+        Me.label1.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.label1.SizeF = New System.Drawing.SizeF(300.0!, 50.4825!)
+        Me.label1.StylePriority.UseBorders = False
+        Me.label1.StylePriority.UseFont = False
+        Me.label1.StylePriority.UseTextAlignment = False
+        Me.label1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.label1.TextFormatString = "{0:$#,00}"
+        '
+        'barCode1
+        '
+        Me.barCode1.AnchorHorizontal = DevExpress.XtraReports.UI.HorizontalAnchorStyles.Left
+        Me.barCode1.AutoModule = True
+        Me.barCode1.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.barCode1.BorderWidth = 1.0!
+        Me.barCode1.Dpi = 254.0!
+        Me.barCode1.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[cod_barras]")})
+        Me.barCode1.Font = New DevExpress.Drawing.DXFont("Times New Roman", 9.75!, DevExpress.Drawing.DXFontStyle.Regular, DevExpress.Drawing.DXGraphicsUnit.Point, New DevExpress.Drawing.DXFontAdditionalProperty() {New DevExpress.Drawing.DXFontAdditionalProperty("GdiCharSet", CType(0, Byte))})
+        Me.barCode1.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
+        Me.barCode1.Module = 5.08!
+        Me.barCode1.Name = "barCode1"
+        Me.barCode1.Padding = New DevExpress.XtraPrinting.PaddingInfo(25, 25, 0, 0, 254.0!)
+        Me.barCode1.SizeF = New System.Drawing.SizeF(300.0!, 94.51749!)
+        Me.barCode1.StylePriority.UseBorders = False
+        Me.barCode1.StylePriority.UseBorderWidth = False
+        Me.barCode1.StylePriority.UseFont = False
+        Me.barCode1.StylePriority.UsePadding = False
+        Me.barCode1.Symbology = Code128Generator1
+        '
+        'topMarginBand1
+        '
+        Me.topMarginBand1.Dpi = 254.0!
+        Me.topMarginBand1.HeightF = 49.0!
+        Me.topMarginBand1.Name = "topMarginBand1"
+        '
+        'parameter1
+        '
+        Me.parameter1.Description = "Parameter1"
+        Me.parameter1.Name = "parameter1"
+        Me.parameter1.Type = GetType(Integer)
+        Me.parameter1.ValueInfo = "0"
+        DynamicListLookUpSettings1.DataMember = "productoslista"
+        DynamicListLookUpSettings1.DataSource = Me.sqlDataSource1
+        DynamicListLookUpSettings1.DisplayMember = "IdLista"
+        DynamicListLookUpSettings1.ValueMember = "IdLista"
+        Me.parameter1.ValueSourceSettings = DynamicListLookUpSettings1
+        '
+        'bottomMarginBand1
+        '
+        Me.bottomMarginBand1.Dpi = 254.0!
+        Me.bottomMarginBand1.HeightF = 5.0!
+        Me.bottomMarginBand1.Name = "bottomMarginBand1"
+        '
+        'ProductosDataSet1
+        '
+        Me.ProductosDataSet1.DataSetName = "productosDataSet"
+        Me.ProductosDataSet1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'ProductoslistaTableAdapter
+        '
+        Me.ProductoslistaTableAdapter.ClearBeforeFill = True
+        '
+        'decimal_param
+        '
+        Me.decimal_param.Description = "Parameter2"
+        Me.decimal_param.Name = "decimal_param"
+        Me.decimal_param.Type = GetType(Integer)
+        Me.decimal_param.ValueInfo = "0"
+        '
+        'stickers3x1_5
+        '
+        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.topMarginBand1, Me.detailBand1, Me.bottomMarginBand1})
+        Me.ComponentStorage.AddRange(New System.ComponentModel.IComponent() {Me.sqlDataSource1, Me.ProductosDataSet1})
+        Me.DataAdapter = Me.ProductoslistaTableAdapter
+        Me.DataMember = "productoslista"
+        Me.DataSource = Me.ProductosDataSet1
+        Me.Dpi = 254.0!
+        Me.FilterString = "[IdLista] = ?parameter1"
+        Me.Margins = New DevExpress.Drawing.DXMargins(111.0!, 0.0!, 49.0!, 5.0!)
+        Me.PageHeight = 2970
+        Me.PageWidth = 2100
+        Me.PaperKind = DevExpress.Drawing.Printing.DXPaperKind.A4
+        Me.ParameterPanelLayoutItems.AddRange(New DevExpress.XtraReports.Parameters.ParameterPanelLayoutItem() {New DevExpress.XtraReports.Parameters.ParameterLayoutItem(Me.parameter1, DevExpress.XtraReports.Parameters.Orientation.Horizontal), New DevExpress.XtraReports.Parameters.ParameterLayoutItem(Me.decimal_param, DevExpress.XtraReports.Parameters.Orientation.Horizontal)})
+        Me.Parameters.AddRange(New DevExpress.XtraReports.Parameters.Parameter() {Me.parameter1, Me.decimal_param})
+        Me.ReportPrintOptions.DetailCountOnEmptyDataSource = 102
+        Me.ReportUnit = DevExpress.XtraReports.UI.ReportUnit.TenthsOfAMillimeter
+        Me.SnapGridSize = 25.0!
+        Me.Version = "23.1"
+        CType(Me.ProductosDataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Friend WithEvents sqlDataSource1 As DevExpress.DataAccess.Sql.SqlDataSource
+    Friend WithEvents parameter1 As DevExpress.XtraReports.Parameters.Parameter
+    Friend WithEvents bottomMarginBand1 As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents ProductosDataSet1 As Mis_Etiquetas.productosDataSet
+    Friend WithEvents ProductoslistaTableAdapter As Mis_Etiquetas.productosDataSetTableAdapters.productoslistaTableAdapter
+    Friend WithEvents decimal_param As DevExpress.XtraReports.Parameters.Parameter
+End Class
