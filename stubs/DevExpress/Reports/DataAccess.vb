@@ -42,6 +42,13 @@ Namespace DevExpress.DataAccess.Sql
 
     Public Class Column
         Public Property Expression As ColumnExpression
+        ''' <summary>The name the column takes in the result, when not the table's.</summary>
+        Public Property ColumnName As String
+
+        Friend Function SelectText() As String
+            Dim text = "[" & Expression.ColumnName & "]"
+            Return If(String.IsNullOrEmpty(ColumnName) OrElse ColumnName = Expression.ColumnName, text, text & " AS [" & ColumnName & "]")
+        End Function
     End Class
 
     Public Class QueryParameter
@@ -74,7 +81,7 @@ Namespace DevExpress.DataAccess.Sql
 
         ''' <summary>SELECT of the query's columns (all when it lists none) from its table.</summary>
         Friend Function SelectText() As String
-            Dim names = If(Columns.Count = 0, "*", String.Join(", ", Columns.Select(Function(c) "[" & c.Expression.ColumnName & "]")))
+            Dim names = If(Columns.Count = 0, "*", String.Join(", ", Columns.Select(Function(c) c.SelectText())))
             Return "SELECT " & names & " FROM [" & Tables(0).Name & "]"
         End Function
     End Class
