@@ -1,0 +1,112 @@
+Imports System.Globalization
+Imports DevExpress.XtraPrinting
+Imports DevExpress.XtraReports.UI
+Imports Mis_Etiquetas
+
+''' <summary>
+''' The label reports against a new productos.mdb in a temporary DataDirectory: list 1 holds three
+''' products, list 12 one more, which StartsWith([IdLista], 1) lets through the query but the
+''' report's own filter leaves out. Prices print in the shop's culture (es-AR).
+''' </summary>
+Public Class ReportTests
+    Implements IDisposable
+
+    Private ReadOnly folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "mis-etiquetas-" & Guid.NewGuid().ToString("N"))
+    Private ReadOnly culture As CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+    Private Shared ReadOnly Products As String(,) = {
+        {"7790001000017", "Yerba mate 1 kg", "1234.56", "$1.234,56", "$1.235"},
+        {"7790001000024", "Azúcar 1 kg", "99.9", "$99,90", "$100"},
+        {"7790001000031", "Aceite de girasol 900 ml", "2500", "$2.500,00", "$2.500"}}
+
+    Public Sub New()
+        IO.Directory.CreateDirectory(folder)
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("es-AR")
+        Dim adapter As New Global.Mis_Etiquetas.productosDataSetTableAdapters.productoslistaTableAdapter()
+        For i = 0 To Products.GetLength(0) - 1
+            adapter.InsertArticuloPrecioModificado("1", Products(i, 0), Products(i, 1), Decimal.Parse(Products(i, 2), CultureInfo.InvariantCulture))
+        Next
+        adapter.InsertArticuloPrecioModificado("12", "7790001000048", "Producto de otra lista", 10D)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Threading.Thread.CurrentThread.CurrentCulture = culture
+        AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
+        Try
+            IO.Directory.Delete(folder, True)
+        Catch ex As IO.IOException
+        End Try
+    End Sub
+
+    ''' <summary>Builds the report for list 1 as frmVistaPrevia2 does; returns every text it printed.</summary>
+    Private Shared Function Texts(report As Object, decimals As Boolean) As List(Of String)
+        report.parameter1.Value = 1
+        report.parameter1.Visible = False
+        report.decimal_param.Value = decimals
+        report.decimal_param.Visible = False
+        report.CreateDocument()
+        Dim pages As List(Of Page) = report.Pages
+        Return pages.SelectMany(Function(p) p.Items).Select(Function(i) i.Text).Where(Function(t) Not String.IsNullOrEmpty(t)).ToList()
+    End Function
+
+    Private Shared Sub AssertListLabels(newReport As Func(Of Object))
+        Dim withCents = Texts(newReport(), True)
+        Dim withoutCents = Texts(newReport(), False)
+        For i = 0 To Products.GetLength(0) - 1
+            Assert.Contains(Products(i, 1), withCents)
+            Assert.Contains(Products(i, 3), withCents)
+            Assert.Contains(Products(i, 4), withoutCents)
+            Assert.DoesNotContain(Products(i, 3), withoutCents)
+        Next
+        Assert.DoesNotContain("Producto de otra lista", withCents)
+    End Sub
+
+    <Fact>
+    Public Sub ADataSetReportPrintsTheListsProducts()
+        AssertListLabels(Function() New Etiquetas2EnA4())
+    End Sub
+
+    <Fact>
+    Public Sub ASqlReportPrintsTheListsProductsWithTheirBarcodes()
+        AssertListLabels(Function() New rollo80_corte_barras())
+        Dim report As New rollo80_corte_barras()
+        Texts(report, False)
+        Dim barcodes = report.Pages.SelectMany(Function(p) p.Items).Where(Function(i) i.BarCode IsNot Nothing).ToList()
+        Assert.Equal({Products(0, 0), Products(1, 0), Products(2, 0)}, barcodes.Select(Function(b) b.Text))
+        Assert.All(barcodes, Sub(b) Assert.IsType(Of DevExpress.XtraPrinting.BarCode.Code128Generator)(b.BarCode))
+    End Sub
+
+    <Fact>
+    Public Sub TheViewerPaintsTheDocumentInAWindow()
+        Dim report As New rollo80_corte_barras()
+        Texts(report, True)
+        Using form As New Form() With {.Width = 500, .Height = 600}
+            Dim viewer As New DevExpress.XtraPrinting.Preview.DocumentViewer() With {.Dock = DockStyle.Fill}
+            form.Controls.Add(viewer)
+            form.Show()
+            Dim blank = Snapshot(viewer)
+            viewer.DocumentSource = report
+            Application.DoEvents()
+            Dim shown = Snapshot(viewer)
+            Assert.Equal(0, blank.Item1)
+            Assert.True(shown.Item1 > 10000, "páginas blancas: " & shown.Item1)
+            Assert.True(shown.Item2 > 1000, "trazos negros: " & shown.Item2)
+        End Using
+    End Sub
+
+    ''' <summary>How many white and how many black pixels the control paints.</summary>
+    Private Shared Function Snapshot(control As Control) As Tuple(Of Integer, Integer)
+        Using bitmap As New System.Drawing.Bitmap(control.Width, control.Height)
+            control.DrawToBitmap(bitmap, New System.Drawing.Rectangle(0, 0, control.Width, control.Height))
+            Dim white = 0, black = 0
+            For x = 0 To bitmap.Width - 1
+                For y = 0 To bitmap.Height - 1
+                    Dim c = bitmap.GetPixel(x, y)
+                    If c.R > 250 AndAlso c.G > 250 AndAlso c.B > 250 Then white += 1
+                    If c.R < 5 AndAlso c.G < 5 AndAlso c.B < 5 Then black += 1
+                Next
+            Next
+            Return Tuple.Create(white, black)
+        End Using
+    End Function
+End Class
