@@ -63,6 +63,11 @@ Namespace Global.System.Data.OleDb
             connection = Nothing
         End Sub
 
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then Close()
+            MyBase.Dispose(disposing)
+        End Sub
+
         Public Overrides ReadOnly Property State As ConnectionState
             Get
                 Return If(connection Is Nothing, ConnectionState.Closed, ConnectionState.Open)

@@ -60,9 +60,8 @@ Public Class DataLayerTests
     Public Sub DeleteTodosProductosEmptiesTheProducts()
         Dim adapter As New Global.Mis_Etiquetas.productosDataSetTableAdapters.productosTableAdapter()
         Dim manager As New Global.Mis_Etiquetas.productosDataSetTableAdapters.TableAdapterManager() With {.productosTableAdapter = adapter}
-        For Each code In {"1", "2"}
-            data.productos.Rows.Add(data.productos.NewRow())
-        Next
+        data.productos.Rows.Add(data.productos.NewRow())
+        data.productos.Rows.Add(data.productos.NewRow())
         manager.UpdateAll(data)
         Assert.Equal(2, adapter.DeleteTodosProductos())
         Assert.Equal(0, adapter.Fill(data.productos))
