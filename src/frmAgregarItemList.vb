@@ -87,7 +87,7 @@ Public Class frmAgregarItemList
                 colorropa = ColorropaTextEdit.Text
                 sizeropa = SizeropaTextEdit.Text
                 Me.Validate()
-                ProductoslistaTableAdapter.InsertArticulo(CStr(IdLista), codebarra, descripcionArticulo, precio, "", "", texto, Ruta, rutacodigo, precio_peso, medida, valor, fechaelaboracion, lote, fechavencimiento, direccion, interno, rne, rnpa, nomempresa, coderopa, marcaropa, modeloropa, colorropa, sizeropa)
+                ProductoslistaTableAdapter.InsertArticulo(CStr(IdLista), codebarra, descripcionArticulo, precio, "", "", texto, Ruta, rutacodigo, precio_peso, medida, valor, fechaelaboracion, lote, fechavencimiento, nomempresa, direccion, interno, rne, rnpa, coderopa, marcaropa, modeloropa, colorropa, sizeropa)
                 ' Refreshes the list in frmArmarListas after every single insert, not once at the
                 ' end.
                 frmArmarListas.CargarDatosListas(IdLista)
@@ -188,7 +188,7 @@ Public Class frmAgregarItemList
                 Try
                     ProductosTableAdapter.FillByDescripcion(ProductosDataSet.productos, descripcion)
 
-                    Cod_barrasTextEdit.Text = ProductosDataSet.Tables(1).Rows(0).Item("codigo de barras").ToString
+                    Cod_barrasTextEdit.Text = ProductosDataSet.Tables(1).Rows(0).Item("codigo_de_barras").ToString
                     PrecioSpinEdit.Value = ProductosDataSet.Tables(1).Rows(0).Item("precio").ToString
 
                 Catch ex As Exception
@@ -209,7 +209,7 @@ Public Class frmAgregarItemList
 
                 ' Same rule as the barcode lookup: no match throws at Rows(0), and a shared
                 ' description takes the first row.
-                Cod_barrasTextEdit.Text = ProductosDataSet.Tables(1).Rows(0).Item("codigo de barras").ToString
+                Cod_barrasTextEdit.Text = ProductosDataSet.Tables(1).Rows(0).Item("codigo_de_barras").ToString
                 PrecioSpinEdit.Value = ProductosDataSet.Tables(1).Rows(0).Item("precio").ToString
                 DescripcionTextEdit.Text = txtDescripcion.Text
 
