@@ -185,6 +185,10 @@ Namespace productosDataSetTableAdapters
             End Using
         End Function
 
+        Public Function Update(table As DataTable) As Integer
+            Return Update(table.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted))
+        End Function
+
         Protected Function Execute(sql As String, ParamArray values() As Object) As Integer
             Using connection As New Global.System.Data.OleDb.OleDbConnection(My.Settings.productosConnectionString),
                   command As New Global.System.Data.OleDb.OleDbCommand(sql, connection)

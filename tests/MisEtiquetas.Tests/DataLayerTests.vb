@@ -59,10 +59,9 @@ Public Class DataLayerTests
     <Fact>
     Public Sub DeleteTodosProductosEmptiesTheProducts()
         Dim adapter As New Global.Mis_Etiquetas.productosDataSetTableAdapters.productosTableAdapter()
-        Dim manager As New Global.Mis_Etiquetas.productosDataSetTableAdapters.TableAdapterManager() With {.productosTableAdapter = adapter}
         data.productos.Rows.Add(data.productos.NewRow())
         data.productos.Rows.Add(data.productos.NewRow())
-        manager.UpdateAll(data)
+        Assert.Equal(2, adapter.Update(data.productos))
         Assert.Equal(2, adapter.DeleteTodosProductos())
         Assert.Equal(0, adapter.Fill(data.productos))
     End Sub
