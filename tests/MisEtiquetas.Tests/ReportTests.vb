@@ -38,20 +38,33 @@ Public Class ReportTests
         End Try
     End Sub
 
-    ''' <summary>Builds the report for list 1 as frmVistaPrevia2 does; returns every text it printed.</summary>
-    Private Shared Function Texts(report As Object, decimals As Boolean) As List(Of String)
+    ''' <summary>The reports for list 1, their parameters set as frmVistaPrevia2 sets them.</summary>
+    Private Shared Function Etiquetas(decimals As Boolean) As XtraReport
+        Dim report As New Etiquetas2EnA4()
         report.parameter1.Value = 1
         report.parameter1.Visible = False
         report.decimal_param.Value = decimals
         report.decimal_param.Visible = False
-        report.CreateDocument()
-        Dim pages As List(Of Page) = report.Pages
-        Return pages.SelectMany(Function(p) p.Items).Select(Function(i) i.Text).Where(Function(t) Not String.IsNullOrEmpty(t)).ToList()
+        Return report
     End Function
 
-    Private Shared Sub AssertListLabels(newReport As Func(Of Object))
-        Dim withCents = Texts(newReport(), True)
-        Dim withoutCents = Texts(newReport(), False)
+    Private Shared Function Rollo(decimals As Boolean) As XtraReport
+        Dim report As New rollo80_corte_barras()
+        report.parameter1.Value = 1
+        report.parameter1.Visible = False
+        report.decimal_param.Value = decimals
+        report.decimal_param.Visible = False
+        Return report
+    End Function
+
+    Private Shared Function Items(report As XtraReport) As IEnumerable(Of PageItem)
+        report.CreateDocument()
+        Return report.Pages.SelectMany(Function(p) p.Items)
+    End Function
+
+    Private Shared Sub AssertListLabels(build As Func(Of Boolean, XtraReport))
+        Dim withCents = Items(build(True)).Select(Function(i) i.Text).ToList()
+        Dim withoutCents = Items(build(False)).Select(Function(i) i.Text).ToList()
         For i = 0 To Products.GetLength(0) - 1
             Assert.Contains(Products(i, 1), withCents)
             Assert.Contains(Products(i, 3), withCents)
@@ -63,23 +76,21 @@ Public Class ReportTests
 
     <Fact>
     Public Sub ADataSetReportPrintsTheListsProducts()
-        AssertListLabels(Function() New Etiquetas2EnA4())
+        AssertListLabels(AddressOf Etiquetas)
     End Sub
 
     <Fact>
     Public Sub ASqlReportPrintsTheListsProductsWithTheirBarcodes()
-        AssertListLabels(Function() New rollo80_corte_barras())
-        Dim report As New rollo80_corte_barras()
-        Texts(report, False)
-        Dim barcodes = report.Pages.SelectMany(Function(p) p.Items).Where(Function(i) i.BarCode IsNot Nothing).ToList()
+        AssertListLabels(AddressOf Rollo)
+        Dim barcodes = Items(Rollo(False)).Where(Function(i) i.BarCode IsNot Nothing).ToList()
         Assert.Equal({Products(0, 0), Products(1, 0), Products(2, 0)}, barcodes.Select(Function(b) b.Text))
         Assert.All(barcodes, Sub(b) Assert.IsType(Of DevExpress.XtraPrinting.BarCode.Code128Generator)(b.BarCode))
     End Sub
 
     <Fact>
     Public Sub TheViewerPaintsTheDocumentInAWindow()
-        Dim report As New rollo80_corte_barras()
-        Texts(report, True)
+        Dim report = Rollo(True)
+        report.CreateDocument()
         Using form As New Form() With {.Width = 500, .Height = 600}
             Dim viewer As New DevExpress.XtraPrinting.Preview.DocumentViewer() With {.Dock = DockStyle.Fill}
             form.Controls.Add(viewer)
