@@ -3,6 +3,12 @@ Namespace DevExpress.XtraEditors
 
     Public Class XtraForm
         Inherits Form
+
+        Public Sub New()
+            Appearance = New Utils.AppearanceObject(Me)
+        End Sub
+
+        Public ReadOnly Property Appearance As Utils.AppearanceObject
     End Class
 
 End Namespace
