@@ -1,6 +1,6 @@
 ' Stand-in for DevExpress.XtraGrid (see README.md): GridControl is a DataGridView that shows its
 ' DataSource through its MainView's columns (field, caption, visibility, order) and sorts the bound
-' list as the view says; edits go to the bound rows.
+' list as the view says. A cell edited in the grid goes to its bound row as DataGridView does it.
 Namespace DevExpress.XtraGrid
 
     Public Class GridControl
@@ -49,15 +49,9 @@ Namespace DevExpress.XtraGrid
                 Return
             End If
             Dim prop = ListBindingHelper.GetListItemProperties(list).Find(sorted.FieldName, True)
-            If prop Is Nothing Then Return
-            list.ApplySort(prop, If(sorted.SortOrder = Data.ColumnSortOrder.Descending, ComponentModel.ListSortDirection.Descending, ComponentModel.ListSortDirection.Ascending))
-        End Sub
-
-        ''' <summary>A cell edit reaches its row in the bound table when the grid is left.</summary>
-        Protected Overrides Sub OnValidated(e As EventArgs)
-            MyBase.OnValidated(e)
-            EndEdit()
-            If DataSource IsNot Nothing AndAlso BindingContext IsNot Nothing Then BindingContext(DataSource, DataMember).EndCurrentEdit()
+            Dim direction = If(sorted.SortOrder = Data.ColumnSortOrder.Descending, ComponentModel.ListSortDirection.Descending, ComponentModel.ListSortDirection.Ascending)
+            If prop Is Nothing OrElse list.IsSorted AndAlso list.SortProperty?.Name = prop.Name AndAlso list.SortDirection = direction Then Return
+            list.ApplySort(prop, direction)
         End Sub
     End Class
 
