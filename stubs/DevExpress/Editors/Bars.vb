@@ -77,6 +77,10 @@ Namespace DevExpress.XtraBars
         Public Property EditValue As Object
         Public Property EditWidth As Integer
         Public Property EditHeight As Integer
+
+        Friend Overrides Function CreateStripItem() As ToolStripItem
+            Return New ToolStripStatusLabel(CStr(EditValue)) With {.Enabled = Enabled, .Visible = Visibility = BarItemVisibility.Always}
+        End Function
     End Class
 
     ''' <summary>Links of a group or status bar: the items it shows, in order.</summary>
