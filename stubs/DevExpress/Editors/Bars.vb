@@ -1,6 +1,6 @@
 ' Stand-in for DevExpress.XtraBars, its ribbon and the print-preview bar items (see README.md): the
-' ribbon is a ToolStrip that shows its first page's groups and their items, the status bar a
-' StatusStrip with its items.
+' ribbon is a ToolStrip that shows its first page's groups as drop-downs of their items, the status
+' bar a StatusStrip with its items.
 ' The items' print, page-setup and export commands are the host's and are not rebuilt, so an item
 ' shows as the designer left it (disabled until a host enables it).
 Namespace DevExpress.XtraBars
@@ -44,7 +44,7 @@ Namespace DevExpress.XtraBars
 
         ''' <summary>The ToolStrip item that shows this bar item.</summary>
         Friend Overridable Function CreateStripItem() As ToolStripItem
-            Dim item As New ToolStripButton(Caption, ImageOptions.Image) With {
+            Dim item As New ToolStripMenuItem(Caption, ImageOptions.Image) With {
                 .Enabled = Enabled,
                 .Visible = Visibility = BarItemVisibility.Always,
                 .ToolTipText = If(SuperTip IsNot Nothing, SuperTip.Text, Hint)}
@@ -96,7 +96,7 @@ End Namespace
 
 Namespace DevExpress.XtraBars.Ribbon
 
-    ''' <summary>A ToolStrip that shows each group of its first page: the group's title, then its items.</summary>
+    ''' <summary>A ToolStrip that shows each group of its first page as a drop-down of its items.</summary>
     Public Class RibbonControl
         Inherits ToolStrip
         Implements ComponentModel.ISupportInitialize
@@ -126,11 +126,11 @@ Namespace DevExpress.XtraBars.Ribbon
             MyBase.OnCreateControl()
             If Pages.Count = 0 Then Return
             For Each group In Pages(0).Groups
-                If MyBase.Items.Count > 0 Then MyBase.Items.Add(New ToolStripSeparator())
-                MyBase.Items.Add(New ToolStripLabel(group.Text) With {.Font = New Font(Font, FontStyle.Bold)})
+                Dim button As New ToolStripDropDownButton(group.Text, group.ImageOptions.Image)
                 For Each link In group.ItemLinks
-                    MyBase.Items.Add(link.CreateStripItem())
+                    button.DropDownItems.Add(link.CreateStripItem())
                 Next
+                MyBase.Items.Add(button)
             Next
         End Sub
     End Class

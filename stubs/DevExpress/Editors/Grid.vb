@@ -8,6 +8,12 @@ Namespace DevExpress.XtraGrid
 
         Private mainViewValue As Views.Base.BaseView
 
+        ''' <summary>Columns share the grid's width, on a white ground.</summary>
+        Public Sub New()
+            AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
+            BackgroundColor = SystemColors.Window
+        End Sub
+
         Public ReadOnly Property ViewCollection As New List(Of Views.Base.BaseView)
 
         Public Property MainView As Views.Base.BaseView
