@@ -44,11 +44,10 @@ Namespace DevExpress.XtraBars
 
         ''' <summary>The ToolStrip item that shows this bar item.</summary>
         Friend Overridable Function CreateStripItem() As ToolStripItem
-            Dim item As New ToolStripMenuItem(Caption, ImageOptions.Image) With {
+            Return New ToolStripMenuItem(Caption, ImageOptions.Image) With {
                 .Enabled = Enabled,
                 .Visible = Visibility = BarItemVisibility.Always,
                 .ToolTipText = If(SuperTip IsNot Nothing, SuperTip.Text, Hint)}
-            Return item
         End Function
     End Class
 
