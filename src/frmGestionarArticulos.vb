@@ -120,7 +120,7 @@ Public Class frmGestionarArticulos
         End If
     End Sub
 
-    Private Sub GridControl1_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub GridControl1_DoubleClick(sender As Object, e As EventArgs) Handles ProductosGridControl.DoubleClick
         Dim id As Integer = DameID()
         With frmArticulo
             .EsNuevo1 = False
@@ -213,9 +213,22 @@ Public Class frmGestionarArticulos
             Dim cb As New System.Data.OleDb.OleDbCommandBuilder(adapterProductos)
 
 
+            ' Rows whose precio changed go to frmPreciosAumentado, which stores them as a new list.
+            Dim aumentados As DataTable = dtProductos.Clone()
+            For Each fila As DataRow In dtProductos.Select("", "", DataViewRowState.ModifiedCurrent)
+                If Not fila("precio").Equals(fila("precio", DataRowVersion.Original)) Then aumentados.ImportRow(fila)
+            Next
+
             ' Actualiza el dataset. 
             adapterProductos.Update(dtProductos)
             MessageBox.Show("Modificación guardada")
+            If aumentados.Rows.Count > 0 Then
+                Dim maxLista = New OleDbCommand("SELECT MAX(IdLista) FROM listas", adapterProductos.SelectCommand.Connection).ExecuteScalar()
+                frmPreciosAumentado.idLista = If(IsDBNull(maxLista), 0, maxLista)
+                frmPreciosAumentado.dtPreciosAumentados = aumentados.DefaultView.ToTable(False, "codigo_de_barras", "descripcion", "precio")
+                frmPreciosAumentado.dtgvPreciosAumentado.DataSource = frmPreciosAumentado.dtPreciosAumentados
+                frmPreciosAumentado.Show()
+            End If
 
         Catch ex As Exception
             MessageBox.Show(ex.Message)

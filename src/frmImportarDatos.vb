@@ -47,7 +47,7 @@ Public Class frmImportarDatos
                 Dim campos() As String = lector.ReadFields()
                 Dim fila As DataRow = Me.ProductosDataSet.productos.NewRow()
                 For i As Integer = 0 To columnas.Length - 1
-                    fila(columnas(i).Trim()) = campos(i)
+                    fila(columnas(i).Trim()) = If(campos(i) = "", DBNull.Value, campos(i))
                 Next
                 Me.ProductosDataSet.productos.Rows.Add(fila)
             End While

@@ -5,7 +5,7 @@ Public Class FormsTests
 
     ''' <summary>Points |DataDirectory| at an empty folder and adds the given products (barcode, description, price) one
     ''' after another.</summary>
-    Private Shared Sub NuevaBase(ParamArray productos As Object()())
+    Friend Shared Sub NuevaBase(ParamArray productos As Object()())
         Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(dir)
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)

@@ -35,6 +35,20 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             MyBase.OnTextChanged(e)
             RaiseEvent EditValueChanged(Me, e)
+            If Not Focused Then PostCodeChange()
+        End Sub
+
+        ''' <summary>
+        ''' Text set by code while the editor has no focus goes to its bound field now: .NET's BindingSource.EndEdit
+        ''' takes such a change from the control, Mono's does not. A value the binding itself shows is left alone.
+        ''' </summary>
+        Private Sub PostCodeChange()
+            For Each b As Binding In DataBindings
+                Dim manager = b.BindingManagerBase
+                If manager Is Nothing OrElse manager.Position < 0 Then Continue For
+                Dim value = manager.GetItemProperties().Find(b.BindingMemberInfo.BindingField, True)?.GetValue(manager.Current)
+                If Text <> If(value Is Nothing OrElse IsDBNull(value), "", value.ToString()) Then b.WriteValue()
+            Next
         End Sub
     End Class
 

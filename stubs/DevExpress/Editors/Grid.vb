@@ -43,6 +43,13 @@ Namespace DevExpress.XtraGrid
             ApplySort()
         End Sub
 
+        ''' <summary>Leaving the grid ends the edit of its current row as well as of its cell (Mono's DataGridView only
+        ''' ends the cell's), so that a save clicked next finds the row changed.</summary>
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            MyBase.OnLeave(e)
+            TryCast(CurrentRow?.DataBoundItem, ComponentModel.IEditableObject)?.EndEdit()
+        End Sub
+
         ''' <summary>Sorts the bound list (a DataView or BindingSource) by the view's sorted column.</summary>
         Friend Sub ApplySort()
             Dim view = TryCast(mainViewValue, Views.Grid.GridView)

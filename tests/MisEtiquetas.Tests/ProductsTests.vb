@@ -1,0 +1,209 @@
+Imports Mis_Etiquetas
+
+''' <summary>
+''' The products jobs as the program runs them: the products window by its default instance (as frmArmarListas shows
+''' it), its buttons clicked, and each window it opens modally answered by a step of Usuario.
+''' </summary>
+Public Class ProductsTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    Private Shared Function Articulos() As frmGestionarArticulos
+        Dim f = Global.Mis_Etiquetas.My.MyProject.Forms.frmGestionarArticulos
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>The descriptions the products grid shows, top to bottom.</summary>
+    Private Shared Function Mostrados(f As frmGestionarArticulos) As String()
+        Return f.ProductosGridControl.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells("descripcion").Value)).ToArray()
+    End Function
+
+    Private Shared Function Guardados() As productosDataSet.productosDataTable
+        Dim tabla As New productosDataSet.productosDataTable()
+        Call New productosDataSetTableAdapters.productosTableAdapter().Fill(tabla)
+        Return tabla
+    End Function
+
+    Private Shared Function Guardado(id As Integer) As DataRow
+        Return Guardados().Select("IdProducto = " & id)(0)
+    End Function
+
+    ''' <summary>Types into frmArticulo's general fields as a user does, field by field, and clicks "Guardar".</summary>
+    Private Shared Function Cargar(codigo As String, descripcion As String, precio As Decimal) As Action(Of Form)
+        Return Sub(f As frmArticulo)
+                   f.Codigo_de_barrasTextEdit.Focus()
+                   f.Codigo_de_barrasTextEdit.Text = codigo
+                   f.DescripcionTextEdit.Focus()
+                   f.DescripcionTextEdit.Text = descripcion
+                   f.PrecioSpinEdit.Focus()
+                   f.PrecioSpinEdit.Value = precio
+                   f.SimpleButton1.Focus()
+                   f.SimpleButton1.PerformClick()
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub CreatesAProductWithItsImageAndRefusesItsBarcodeTwice()
+        FormsTests.NuevaBase()
+        Dim imagen = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".png")
+        IO.File.WriteAllBytes(imagen, {0})
+        Dim f = Articulos()
+        Using u As New Usuario(Sub(a As frmArticulo)
+                                   a.comboTipoArticulo.SelectedItem = "Productos con imágenes"
+                                   a.SimpleButton3.PerformClick()
+                               End Sub,
+                               Usuario.Elegir(imagen),
+                               Cargar("111", "Arroz", 10.5D), Usuario.Aceptar,
+                               Cargar("111", "Otro arroz", 9D), Usuario.Aceptar,
+                               Sub(a) a.Close())
+            f.SimpleButton3.PerformClick()
+            Assert.Equal({"Se agregó el artículo a la lista", "El Código ya existe!"}, u.Mensajes)
+        End Using
+        Assert.Equal({"Arroz"}, Mostrados(f))
+        Assert.Equal(1, Guardados().Rows.Count)
+        Assert.Equal(10.5D, Guardado(1)("precio"))
+        Assert.Equal(imagen, Guardado(1)("imagen"))
+    End Sub
+
+    <Fact>
+    Public Sub SearchShowsTheProductOrOffersToCreateIt()
+        FormsTests.NuevaBase({"111", "Arroz", 10D}, {"222", "Fideos", 20D})
+        Dim f = Articulos()
+        f.codbarrasfind.Text = "222"
+        f.SimpleButton1.PerformClick()
+        Assert.Equal({"Fideos"}, Mostrados(f))
+        f.codbarrasfind.Text = "999"
+        Dim nuevo As Boolean
+        Using u As New Usuario(Usuario.Si, Sub(a As frmArticulo)
+                                                nuevo = a.EsNuevo1
+                                                a.Close()
+                                            End Sub)
+            f.SimpleButton1.PerformClick()
+            Assert.Equal({"El artículo buscado no existe, ¿desea crearlo?"}, u.Mensajes)
+        End Using
+        Assert.True(nuevo)
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickingAProductEditsIt()
+        FormsTests.NuevaBase({"111", "Arroz", 10D}, {"222", "Fideos", 20D})
+        Dim f = Articulos()
+        f.ProductosGridControl.CurrentCell = f.ProductosGridControl.Rows(1).Cells("descripcion")
+        Using u As New Usuario(Cargar("111", "Arroz largo", 12D), Usuario.Aceptar)
+            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.ProductosGridControl, {EventArgs.Empty})
+            Assert.Equal({"Se actualizó el artículo!"}, u.Mensajes)
+        End Using
+        Assert.Equal({"Fideos", "Arroz largo"}, Mostrados(f))
+        Assert.Equal(12D, Guardado(1)("precio"))
+    End Sub
+
+    <Fact>
+    Public Sub DeletesOneProductThenAll()
+        FormsTests.NuevaBase({"111", "Arroz", 10D}, {"222", "Fideos", 20D}, {"333", "Yerba", 30D})
+        Dim f = Articulos()
+        f.ProductosGridControl.CurrentCell = f.ProductosGridControl.Rows(1).Cells("descripcion")
+        Using New Usuario(Usuario.Si, Usuario.Aceptar)
+            f.ToolStripMenuItem3.PerformClick()
+        End Using
+        Assert.Equal({"Yerba", "Arroz"}, Mostrados(f))
+        Using New Usuario(Usuario.Si, Usuario.Aceptar)
+            f.SimpleButton5.PerformClick()
+        End Using
+        Assert.Empty(Mostrados(f))
+        Assert.Equal(0, Guardados().Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ImportsTheProductsOfACsvFile()
+        FormsTests.NuevaBase()
+        Dim csv = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".csv")
+        IO.File.WriteAllText(csv, "codigo_de_barras,descripcion,precio" & vbLf & "111,Arroz,10" & vbLf & "222,""Fideos, 500 g"",20" & vbLf & "333,Yerba," & vbLf)
+        Dim f = Articulos()
+        Using u As New Usuario(Sub(i As frmImportarDatos) i.btnImportar.PerformClick(), Usuario.Elegir(csv), Usuario.Aceptar)
+            f.SimpleButton4.PerformClick()
+            Assert.Equal({"Se importaron 3 artículos"}, u.Mensajes)
+        End Using
+        Assert.Equal({"Yerba", "Fideos, 500 g", "Arroz"}, Mostrados(f))
+        Assert.True(Guardados().Select("codigo_de_barras = '333'")(0).IsNull("precio"))
+    End Sub
+
+    ''' <summary>Two prices and a description changed in the grid: "Guardar Cambios" saves the three and takes the two
+    ''' raised products to frmPreciosAumentado, whose "Guardar e Imprimir" puts them in a new list.</summary>
+    <Fact>
+    Public Sub RaisedPricesSavedInTheGridMakeANewList()
+        FormsTests.NuevaBase({"111", "Arroz", 10D}, {"222", "Fideos", 20D}, {"333", "Yerba", 30D})
+        Call New productosDataSetTableAdapters.listasTableAdapter().InsertarLista("Lácteos")
+        Dim f = Articulos()
+        Dim grilla = f.ProductosGridControl
+        For Each celda In {grilla.Rows(0).Cells("precio"), grilla.Rows(1).Cells("descripcion"), grilla.Rows(2).Cells("precio")}
+            grilla.Focus()
+            grilla.CurrentCell = celda
+            grilla.BeginEdit(True)
+            grilla.EditingControl.Text = If(celda.OwningColumn.Name = "precio", "99.5", "Fideos largos")
+        Next
+        Using New Usuario(Usuario.Aceptar)
+            f.cmdGuardarCambio.Focus()
+            f.cmdGuardarCambio.PerformClick()
+        End Using
+        Assert.Equal({"Fideos largos", 99.5D, 99.5D}, {Guardado(2)("descripcion"), Guardado(3)("precio"), Guardado(1)("precio")})
+
+        Dim aumentado = Global.Mis_Etiquetas.My.MyProject.Forms.frmPreciosAumentado
+        Assert.True(aumentado.Visible)
+        Using New Usuario(Usuario.Aceptar, Usuario.Aceptar)
+            aumentado.cmdGuardarActualizado.PerformClick()
+        End Using
+        Dim lista As New productosDataSet.productoslistaDataTable()
+        Call New productosDataSetTableAdapters.productoslistaTableAdapter().Fill(lista)
+        Assert.Equal({"2 111 Arroz 99.5", "2 333 Yerba 99.5"}, lista.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r("IdLista"), r("cod_barras"), r("descripcion"), CDec(r("precio")).ToString(Globalization.CultureInfo.InvariantCulture))))
+    End Sub
+End Class
+
+''' <summary>
+''' Answers, one step each, the windows the program opens modally (message boxes, dialogs) as a user would: a step gets
+''' the newest modal window once it is on top. Keeps the text of each message box it answers.
+''' </summary>
+Friend Class Usuario
+    Implements IDisposable
+
+    Private WithEvents reloj As New Timer() With {.Interval = 20}
+    Private ReadOnly pasos As Queue(Of Action(Of Form))
+    Private atendida As Form
+    Public ReadOnly Mensajes As New List(Of String)
+
+    Public Shared ReadOnly Si As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Yes
+    Public Shared ReadOnly Aceptar As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
+
+    ''' <summary>Types a path into Mono's file dialog and opens it.</summary>
+    Public Shared Function Elegir(ruta As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = ruta
+                   CType(f.AcceptButton, Button).PerformClick()
+               End Sub
+    End Function
+
+    Public Sub New(ParamArray pasos As Action(Of Form)())
+        Me.pasos = New Queue(Of Action(Of Form))(pasos)
+        reloj.Start()
+    End Sub
+
+    Private Sub reloj_Tick(sender As Object, e As EventArgs) Handles reloj.Tick
+        Dim arriba = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+        If arriba Is Nothing OrElse arriba Is atendida Then Return
+        atendida = arriba
+        Dim texto = arriba.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        If texto IsNot Nothing Then Mensajes.Add(texto.GetValue(arriba))
+        ' With no step left the window is closed, so that the test goes on to fail on what it checks.
+        arriba.BeginInvoke(If(pasos.Count > 0, pasos.Dequeue(), Sub(f As Form) f.Close()), arriba)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        reloj.Dispose()
+    End Sub
+End Class
