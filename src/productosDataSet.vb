@@ -234,6 +234,10 @@ Namespace productosDataSetTableAdapters
             MyBase.New("productoslista")
         End Sub
 
+        Public Function FillByIdLista(table As productosDataSet.productoslistaDataTable, IdLista As String) As Integer
+            Return FillWhere(table, " WHERE IdLista = ?", IdLista)
+        End Function
+
         ''' <summary>
         ''' Adds one row to a list. Callers pass "" for precio2 and precio3, which are stored as
         ''' NULL; any other value must convert to Decimal.

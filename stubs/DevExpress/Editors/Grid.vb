@@ -8,8 +8,9 @@ Namespace DevExpress.XtraGrid
 
         Private mainViewValue As Views.Base.BaseView
 
-        ''' <summary>Columns share the grid's width, on a white ground.</summary>
+        ''' <summary>Columns share the grid's width, on a white ground, with no row for new items.</summary>
         Public Sub New()
+            AllowUserToAddRows = False
             AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
             BackgroundColor = SystemColors.Window
         End Sub

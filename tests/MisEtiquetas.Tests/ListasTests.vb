@@ -1,0 +1,73 @@
+Imports Mis_Etiquetas
+
+''' <summary>The list jobs from the program's first window, each window it opens modally answered by a step of Usuario.</summary>
+Public Class ListasTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>Types into a box as a user does and leaves it.</summary>
+    Private Shared Sub Escribir(control As Control, texto As String)
+        control.Focus()
+        control.Text = texto
+        control.FindForm().SelectNextControl(control, True, True, True, True)
+    End Sub
+
+    Private Shared Function Nombrar(nombre As String) As Action(Of Form)
+        Return Sub(f As frmCrearLaLista)
+                   Escribir(f.NombreListaTextEdit, nombre)
+                   f.btnAgregar.PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>The rows the lists window shows for the selected list, as "descripcion precio".</summary>
+    Private Shared Function Filas(lista As frmArmarListas) As String()
+        Return lista.ProductosDataSet.productoslista.Select("", "IdItem").Select(Function(r) CStr(r("descripcion")) & " " & CDec(r("precio")).ToString("0.00", Globalization.CultureInfo.InvariantCulture)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub AListIsCreatedRenamedAndFilledThroughBothAddForms()
+        FormsTests.NuevaBase({"111", "Arroz", 10.5D}, {"222", "Fideos", 20D})
+        Dim lista = Global.Mis_Etiquetas.My.MyProject.Forms.frmArmarListas
+        lista.Show()
+        Dim trasAgregar As String() = Nothing, codigoHallado As String = Nothing
+        Using u As New Usuario(Nombrar("Lista 1"), Usuario.Aceptar, Nombrar("Lista Uno"), Usuario.Aceptar,
+                               Sub(f As frmAgregarInList)
+                                   Escribir(f.Codigo_de_barrasTextEdit, "111")
+                                   f.EtiquetaSpinEdit.Value = 2
+                                   f.btnAgregar1.PerformClick()
+                                   trasAgregar = Filas(lista)
+                                   f.comboTipoArticulo.SelectedItem = "Fraccionados"
+                                   Escribir(f.DescripcionTextEdit, "Queso")
+                                   f.Precio_x_unidadSpinEdit.Value = 100
+                                   f.pesoSpinEdit.Value = 1.5D
+                                   f.SpinEdit3.Value = 1
+                                   f.btnAgregar3.PerformClick()
+                                   f.Close()
+                               End Sub, Usuario.Aceptar, Usuario.Aceptar,
+                               Sub(f As frmAgregarItemList)
+                                   Escribir(f.txtDescripcion, "Fideos")
+                                   codigoHallado = f.Cod_barrasTextEdit.Text
+                                   f.SimpleButton1.PerformClick()
+                                   f.PrecioSpinEdit.Value = 0
+                                   f.SimpleButton1.PerformClick()
+                                   f.Close()
+                               End Sub, Usuario.Aceptar, Usuario.Aceptar)
+            lista.btnNuevaLista.PerformClick()
+            Assert.Equal("Lista 1", lista.ListasBindingSource.Current("NombreLista"))
+            lista.btnEditarLista.PerformClick()
+            Assert.Equal({"Lista Uno"}, lista.ProductosDataSet.listas.Rows.Cast(Of DataRow).Select(Function(r) r("NombreLista")))
+            lista.btnAgregarProductos.PerformClick()
+            Assert.Equal({"Arroz 10.50", "Arroz 10.50"}, trasAgregar)
+            Assert.Equal({"Arroz 10.50", "Arroz 10.50", "Queso 150.00"}, Filas(lista))
+            lista.btnAgregarItem.PerformClick()
+            Assert.Equal("222", codigoHallado)
+            Assert.Equal({"Arroz 10.50", "Arroz 10.50", "Queso 150.00", "Fideos 20.00"}, Filas(lista))
+            Assert.Equal("Ingrese Precio", u.Mensajes.Last())
+        End Using
+    End Sub
+End Class
