@@ -416,7 +416,7 @@ Public Class frmVistaPrevia2
 
             ' Only the list id is passed to this template. The decimal checkbox has no effect on
             ' it.
-            Dim gondo As New PrecioMayoristaMinorista
+            Dim gondo As New mayorista3PreciosA4
             gondo.parameter1.Value = lista
             gondo.parameter1.Visible = False
             gondo.CreateDocument()

@@ -1,0 +1,281 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class mayorista3PreciosResaltados
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'XtraReport overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Report Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Report Designer
+    'It can be modified using the Report Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim selectQuery1 As DevExpress.DataAccess.Sql.SelectQuery = New DevExpress.DataAccess.Sql.SelectQuery()
+        Dim column1 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim columnExpression1 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim table1 As DevExpress.DataAccess.Sql.Table = New DevExpress.DataAccess.Sql.Table()
+        Dim column2 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim columnExpression2 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim column3 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim columnExpression3 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim column4 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim columnExpression4 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim column5 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim columnExpression5 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim column6 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim columnExpression6 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim column7 As DevExpress.DataAccess.Sql.Column = New DevExpress.DataAccess.Sql.Column()
+        Dim columnExpression7 As DevExpress.DataAccess.Sql.ColumnExpression = New DevExpress.DataAccess.Sql.ColumnExpression()
+        Dim queryParameter1 As DevExpress.DataAccess.Sql.QueryParameter = New DevExpress.DataAccess.Sql.QueryParameter()
+        Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
+        Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
+        Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
+        Me.panel1 = New DevExpress.XtraReports.UI.XRPanel()
+        Me.label1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.label2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.label4 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.label6 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.panel2 = New DevExpress.XtraReports.UI.XRPanel()
+        Me.label3 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.label5 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.label7 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.sqlDataSource1 = New DevExpress.DataAccess.Sql.SqlDataSource(Me.components)
+        Me.parameter1 = New DevExpress.XtraReports.Parameters.Parameter()
+        Me.decimal_param = New DevExpress.XtraReports.Parameters.Parameter()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.panel1})
+        Me.Detail.Dpi = 254.0!
+        Me.Detail.HeightF = 700.0!
+        Me.Detail.Name = "Detail"
+        '
+        'TopMargin
+        '
+        Me.TopMargin.Dpi = 254.0!
+        Me.TopMargin.HeightF = 50.0!
+        Me.TopMargin.Name = "TopMargin"
+        '
+        'BottomMargin
+        '
+        Me.BottomMargin.Dpi = 254.0!
+        Me.BottomMargin.HeightF = 50.0!
+        Me.BottomMargin.Name = "BottomMargin"
+        '
+        'panel1
+        '
+        Me.panel1.Borders = DevExpress.XtraPrinting.BorderSide.All
+        Me.panel1.CanGrow = False
+        Me.panel1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.label1, Me.label2, Me.label4, Me.label6, Me.panel2})
+        Me.panel1.Dpi = 254.0!
+        Me.panel1.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
+        Me.panel1.Name = "panel1"
+        Me.panel1.SizeF = New System.Drawing.SizeF(1900.0!, 690.0!)
+        '
+        'label1
+        '
+        Me.label1.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.label1.CanGrow = False
+        Me.label1.Dpi = 254.0!
+        Me.label1.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[descripcion]")})
+        Me.label1.Font = New DevExpress.Drawing.DXFont("Times New Roman", 30.0!)
+        Me.label1.LocationFloat = New DevExpress.Utils.PointFloat(50.0!, 20.0!)
+        Me.label1.Multiline = True
+        Me.label1.Name = "label1"
+        Me.label1.SizeF = New System.Drawing.SizeF(1800.0!, 200.0!)
+        Me.label1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.label1.TextFitMode = DevExpress.XtraReports.UI.TextFitMode.ShrinkOnly
+        '
+        'label2
+        '
+        Me.label2.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.label2.Dpi = 254.0!
+        Me.label2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[cant3]")})
+        Me.label2.Font = New DevExpress.Drawing.DXFont("Times New Roman", 24.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.label2.LocationFloat = New DevExpress.Utils.PointFloat(25.0!, 240.0!)
+        Me.label2.Multiline = True
+        Me.label2.Name = "label2"
+        Me.label2.SizeF = New System.Drawing.SizeF(600.0!, 90.0!)
+        Me.label2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.label2.TextFormatString = "x {0}"
+        '
+        'label4
+        '
+        Me.label4.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.label4.Dpi = 254.0!
+        Me.label4.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[cant2]")})
+        Me.label4.Font = New DevExpress.Drawing.DXFont("Times New Roman", 24.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.label4.LocationFloat = New DevExpress.Utils.PointFloat(650.0!, 240.0!)
+        Me.label4.Multiline = True
+        Me.label4.Name = "label4"
+        Me.label4.SizeF = New System.Drawing.SizeF(600.0!, 90.0!)
+        Me.label4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.label4.TextFormatString = "x {0}"
+        '
+        'label6
+        '
+        Me.label6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.label6.Dpi = 254.0!
+        Me.label6.Font = New DevExpress.Drawing.DXFont("Arial", 18.0!)
+        Me.label6.LocationFloat = New DevExpress.Utils.PointFloat(1275.0!, 240.0!)
+        Me.label6.Multiline = True
+        Me.label6.Name = "label6"
+        Me.label6.SizeF = New System.Drawing.SizeF(600.0!, 90.0!)
+        Me.label6.Text = "Precio de Lista"
+        Me.label6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'panel2
+        '
+        Me.panel2.BackColor = System.Drawing.Color.Black
+        Me.panel2.CanGrow = False
+        Me.panel2.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.label3, Me.label5, Me.label7})
+        Me.panel2.Dpi = 254.0!
+        Me.panel2.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 330.0!)
+        Me.panel2.Name = "panel2"
+        Me.panel2.SizeF = New System.Drawing.SizeF(1900.0!, 220.0!)
+        '
+        'label3
+        '
+        Me.label3.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.label3.CanGrow = False
+        Me.label3.Dpi = 254.0!
+        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio3])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio3])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label3.Font = New DevExpress.Drawing.DXFont("Times New Roman", 36.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.label3.ForeColor = System.Drawing.Color.White
+        Me.label3.LocationFloat = New DevExpress.Utils.PointFloat(25.0!, 10.0!)
+        Me.label3.Multiline = True
+        Me.label3.Name = "label3"
+        Me.label3.SizeF = New System.Drawing.SizeF(600.0!, 200.0!)
+        Me.label3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.label3.TextFitMode = DevExpress.XtraReports.UI.TextFitMode.ShrinkOnly
+        '
+        'label5
+        '
+        Me.label5.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.label5.CanGrow = False
+        Me.label5.Dpi = 254.0!
+        Me.label5.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label5.Font = New DevExpress.Drawing.DXFont("Times New Roman", 32.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.label5.ForeColor = System.Drawing.Color.White
+        Me.label5.LocationFloat = New DevExpress.Utils.PointFloat(650.0!, 10.0!)
+        Me.label5.Multiline = True
+        Me.label5.Name = "label5"
+        Me.label5.SizeF = New System.Drawing.SizeF(600.0!, 200.0!)
+        Me.label5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.label5.TextFitMode = DevExpress.XtraReports.UI.TextFitMode.ShrinkOnly
+        '
+        'label7
+        '
+        Me.label7.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.label7.CanGrow = False
+        Me.label7.Dpi = 254.0!
+        Me.label7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label7.Font = New DevExpress.Drawing.DXFont("Times New Roman", 28.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.label7.ForeColor = System.Drawing.Color.White
+        Me.label7.LocationFloat = New DevExpress.Utils.PointFloat(1275.0!, 10.0!)
+        Me.label7.Multiline = True
+        Me.label7.Name = "label7"
+        Me.label7.SizeF = New System.Drawing.SizeF(600.0!, 200.0!)
+        Me.label7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.label7.TextFitMode = DevExpress.XtraReports.UI.TextFitMode.ShrinkOnly
+        '
+        'sqlDataSource1
+        '
+        Me.sqlDataSource1.ConnectionName = "Mis_Etiquetas.My.MySettings.productosConnectionString"
+        Me.sqlDataSource1.Name = "sqlDataSource1"
+        columnExpression1.ColumnName = "IdLista"
+        table1.Name = "productoslista"
+        columnExpression1.Table = table1
+        column1.Expression = columnExpression1
+        columnExpression2.ColumnName = "descripcion"
+        columnExpression2.Table = table1
+        column2.Expression = columnExpression2
+        columnExpression3.ColumnName = "precio"
+        columnExpression3.Table = table1
+        column3.Expression = columnExpression3
+        columnExpression4.ColumnName = "precio2"
+        columnExpression4.Table = table1
+        column4.Expression = columnExpression4
+        columnExpression5.ColumnName = "cant2"
+        columnExpression5.Table = table1
+        column5.Expression = columnExpression5
+        columnExpression6.ColumnName = "precio3"
+        columnExpression6.Table = table1
+        column6.Expression = columnExpression6
+        columnExpression7.ColumnName = "cant3"
+        columnExpression7.Table = table1
+        column7.Expression = columnExpression7
+        selectQuery1.Columns.Add(column1)
+        selectQuery1.Columns.Add(column2)
+        selectQuery1.Columns.Add(column3)
+        selectQuery1.Columns.Add(column4)
+        selectQuery1.Columns.Add(column5)
+        selectQuery1.Columns.Add(column6)
+        selectQuery1.Columns.Add(column7)
+        selectQuery1.FilterString = "[productoslista.IdLista] = ?parameter1"
+        selectQuery1.Name = "productoslista"
+        queryParameter1.Name = "parameter1"
+        queryParameter1.Type = GetType(DevExpress.DataAccess.Expression)
+        queryParameter1.Value = New DevExpress.DataAccess.Expression("?parameter1", GetType(Integer))
+        selectQuery1.Parameters.Add(queryParameter1)
+        selectQuery1.Tables.Add(table1)
+        Me.sqlDataSource1.Queries.AddRange(New DevExpress.DataAccess.Sql.SqlQuery() {selectQuery1})
+        '
+        'parameter1
+        '
+        Me.parameter1.Description = "Parameter1"
+        Me.parameter1.Name = "parameter1"
+        Me.parameter1.Type = GetType(Integer)
+        Me.parameter1.ValueInfo = "0"
+        '
+        'decimal_param
+        '
+        Me.decimal_param.Description = "Parameter2"
+        Me.decimal_param.Name = "decimal_param"
+        Me.decimal_param.Type = GetType(Boolean)
+        Me.decimal_param.ValueInfo = "False"
+        '
+        'mayorista3PreciosResaltados
+        '
+        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.TopMargin, Me.BottomMargin})
+        Me.ComponentStorage.AddRange(New System.ComponentModel.IComponent() {Me.sqlDataSource1})
+        Me.DataMember = "productoslista"
+        Me.DataSource = Me.sqlDataSource1
+        Me.Dpi = 254.0!
+        Me.Margins = New DevExpress.Drawing.DXMargins(87.0!, 50.0!, 50.0!, 50.0!)
+        Me.PageHeight = 2970
+        Me.PageWidth = 2100
+        Me.PaperKind = DevExpress.Drawing.Printing.DXPaperKind.A4
+        Me.Parameters.AddRange(New DevExpress.XtraReports.Parameters.Parameter() {Me.parameter1, Me.decimal_param})
+        Me.ReportUnit = DevExpress.XtraReports.UI.ReportUnit.TenthsOfAMillimeter
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+
+    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
+    Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents panel1 As DevExpress.XtraReports.UI.XRPanel
+    Friend WithEvents label1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents label2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents label4 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents label6 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents panel2 As DevExpress.XtraReports.UI.XRPanel
+    Friend WithEvents label3 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents label5 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents label7 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents sqlDataSource1 As DevExpress.DataAccess.Sql.SqlDataSource
+    Friend WithEvents parameter1 As DevExpress.XtraReports.Parameters.Parameter
+    Friend WithEvents decimal_param As DevExpress.XtraReports.Parameters.Parameter
+End Class
