@@ -83,7 +83,7 @@ Partial Class BratezaReport
         'line1
         '
         Me.line1.Dpi = 254.0!
-        Me.line1.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 130.0!)
+        Me.line1.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 95.0!)
         Me.line1.Name = "line1"
         Me.line1.SizeF = New System.Drawing.SizeF(499.0!, 5.0!)
         '
@@ -93,11 +93,11 @@ Partial Class BratezaReport
         Me.label1.CanGrow = False
         Me.label1.Dpi = 254.0!
         Me.label1.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[descripcion]")})
-        Me.label1.Font = New DevExpress.Drawing.DXFont("Arial", 12.0!)
-        Me.label1.LocationFloat = New DevExpress.Utils.PointFloat(25.0!, 13.0!)
+        Me.label1.Font = New DevExpress.Drawing.DXFont("Arial", 11.0!)
+        Me.label1.LocationFloat = New DevExpress.Utils.PointFloat(25.0!, 10.0!)
         Me.label1.Multiline = True
         Me.label1.Name = "label1"
-        Me.label1.SizeF = New System.Drawing.SizeF(450.0!, 95.0!)
+        Me.label1.SizeF = New System.Drawing.SizeF(450.0!, 80.0!)
         Me.label1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
         Me.label1.TextFitMode = DevExpress.XtraReports.UI.TextFitMode.ShrinkOnly
         '
@@ -107,11 +107,11 @@ Partial Class BratezaReport
         Me.label2.CanGrow = False
         Me.label2.Dpi = 254.0!
         Me.label2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
-        Me.label2.Font = New DevExpress.Drawing.DXFont("Arial", 20.0!, DevExpress.Drawing.DXFontStyle.Bold)
-        Me.label2.LocationFloat = New DevExpress.Utils.PointFloat(10.0!, 146.0!)
+        Me.label2.Font = New DevExpress.Drawing.DXFont("Arial", 14.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.label2.LocationFloat = New DevExpress.Utils.PointFloat(200.0!, 100.0!)
         Me.label2.Multiline = True
         Me.label2.Name = "label2"
-        Me.label2.SizeF = New System.Drawing.SizeF(235.0!, 94.0!)
+        Me.label2.SizeF = New System.Drawing.SizeF(290.0!, 90.0!)
         Me.label2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
         Me.label2.TextFitMode = DevExpress.XtraReports.UI.TextFitMode.ShrinkOnly
         '
@@ -121,11 +121,11 @@ Partial Class BratezaReport
         Me.label3.CanGrow = False
         Me.label3.Dpi = 254.0!
         Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
-        Me.label3.Font = New DevExpress.Drawing.DXFont("Arial", 20.0!, DevExpress.Drawing.DXFontStyle.Bold)
-        Me.label3.LocationFloat = New DevExpress.Utils.PointFloat(255.0!, 146.0!)
+        Me.label3.Font = New DevExpress.Drawing.DXFont("Arial", 14.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.label3.LocationFloat = New DevExpress.Utils.PointFloat(200.0!, 195.0!)
         Me.label3.Multiline = True
         Me.label3.Name = "label3"
-        Me.label3.SizeF = New System.Drawing.SizeF(235.0!, 94.0!)
+        Me.label3.SizeF = New System.Drawing.SizeF(290.0!, 90.0!)
         Me.label3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
         Me.label3.TextFitMode = DevExpress.XtraReports.UI.TextFitMode.ShrinkOnly
         '
@@ -133,25 +133,25 @@ Partial Class BratezaReport
         '
         Me.label4.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label4.Dpi = 254.0!
-        Me.label4.Font = New DevExpress.Drawing.DXFont("Times New Roman", 10.0!, DevExpress.Drawing.DXFontStyle.Bold)
-        Me.label4.LocationFloat = New DevExpress.Utils.PointFloat(10.0!, 240.0!)
+        Me.label4.Font = New DevExpress.Drawing.DXFont("Times New Roman", 9.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.label4.LocationFloat = New DevExpress.Utils.PointFloat(10.0!, 115.0!)
         Me.label4.Multiline = True
         Me.label4.Name = "label4"
-        Me.label4.SizeF = New System.Drawing.SizeF(235.0!, 58.0!)
+        Me.label4.SizeF = New System.Drawing.SizeF(190.0!, 60.0!)
         Me.label4.Text = "Por Menor"
-        Me.label4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.label4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
         '
         'label5
         '
         Me.label5.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label5.Dpi = 254.0!
         Me.label5.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[cant2]")})
-        Me.label5.Font = New DevExpress.Drawing.DXFont("Times New Roman", 10.0!, DevExpress.Drawing.DXFontStyle.Bold)
-        Me.label5.LocationFloat = New DevExpress.Utils.PointFloat(255.0!, 240.0!)
+        Me.label5.Font = New DevExpress.Drawing.DXFont("Times New Roman", 9.0!, DevExpress.Drawing.DXFontStyle.Bold)
+        Me.label5.LocationFloat = New DevExpress.Utils.PointFloat(10.0!, 205.0!)
         Me.label5.Multiline = True
         Me.label5.Name = "label5"
-        Me.label5.SizeF = New System.Drawing.SizeF(235.0!, 58.0!)
-        Me.label5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.label5.SizeF = New System.Drawing.SizeF(190.0!, 90.0!)
+        Me.label5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
         Me.label5.TextFormatString = "Por Mayor x {0}"
         '
         'sqlDataSource1

@@ -171,7 +171,7 @@ Partial Class TipoBalanzaReport1
         Me.label8.LocationFloat = New DevExpress.Utils.PointFloat(14.0!, 180.0!)
         Me.label8.Multiline = True
         Me.label8.Name = "label8"
-        Me.label8.SizeF = New System.Drawing.SizeF(120.0!, 40.0!)
+        Me.label8.SizeF = New System.Drawing.SizeF(150.0!, 40.0!)
         Me.label8.Text = "Precio x Kg:"
         Me.label8.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
         '
@@ -181,10 +181,10 @@ Partial Class TipoBalanzaReport1
         Me.label9.Dpi = 254.0!
         Me.label9.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[precioPeso]")})
         Me.label9.Font = New DevExpress.Drawing.DXFont("Arial Narrow", 10.0!, DevExpress.Drawing.DXFontStyle.Bold)
-        Me.label9.LocationFloat = New DevExpress.Utils.PointFloat(134.0!, 180.0!)
+        Me.label9.LocationFloat = New DevExpress.Utils.PointFloat(164.0!, 180.0!)
         Me.label9.Multiline = True
         Me.label9.Name = "label9"
-        Me.label9.SizeF = New System.Drawing.SizeF(140.0!, 40.0!)
+        Me.label9.SizeF = New System.Drawing.SizeF(110.0!, 40.0!)
         Me.label9.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
         Me.label9.TextFormatString = "{0:$0.00}"
         '
@@ -203,6 +203,7 @@ Partial Class TipoBalanzaReport1
         'label11
         '
         Me.label11.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.label11.CanGrow = False
         Me.label11.Dpi = 254.0!
         Me.label11.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label11.Font = New DevExpress.Drawing.DXFont("Arial Narrow", 15.0!, DevExpress.Drawing.DXFontStyle.Bold)
@@ -211,6 +212,7 @@ Partial Class TipoBalanzaReport1
         Me.label11.Name = "label11"
         Me.label11.SizeF = New System.Drawing.SizeF(260.0!, 80.0!)
         Me.label11.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.label11.TextFitMode = DevExpress.XtraReports.UI.TextFitMode.ShrinkOnly
         '
         'barCode1
         '

@@ -204,6 +204,7 @@ Partial Class tipoBalanza4
         'label10
         '
         Me.label10.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.label10.CanGrow = False
         Me.label10.Dpi = 254.0!
         Me.label10.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label10.Font = New DevExpress.Drawing.DXFont("Arial Narrow", 14.0!, DevExpress.Drawing.DXFontStyle.Bold)
@@ -212,6 +213,7 @@ Partial Class tipoBalanza4
         Me.label10.Name = "label10"
         Me.label10.SizeF = New System.Drawing.SizeF(280.0!, 80.0!)
         Me.label10.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.label10.TextFitMode = DevExpress.XtraReports.UI.TextFitMode.ShrinkOnly
         '
         'barCode1
         '
