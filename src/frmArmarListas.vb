@@ -60,45 +60,45 @@ Public Class frmArmarListas
     End Sub
 
     Private Sub btnNuevaLista_Click(sender As Object, e As EventArgs) Handles btnNuevaLista.Click
-        With New frmCrearLaLista
-            .EsNuevo1 = True
-            .ShowDialog()
-        End With
+        Using f As New frmCrearLaLista
+            f.EsNuevo1 = True
+            f.ShowDialog()
+        End Using
     End Sub
 
     Private Sub btnEditarLista_Click(sender As Object, e As EventArgs) Handles btnEditarLista.Click
         If IdListaSeleccionada() = 0 Then
             Exit Sub
         End If
-        With New frmCrearLaLista
-            .EsNuevo1 = False
-            .IdLista1 = IdListaSeleccionada()
-            .ShowDialog()
-        End With
+        Using f As New frmCrearLaLista
+            f.EsNuevo1 = False
+            f.IdLista1 = IdListaSeleccionada()
+            f.ShowDialog()
+        End Using
     End Sub
 
     Private Sub btnAgregarProductos_Click(sender As Object, e As EventArgs) Handles btnAgregarProductos.Click
         If IdListaSeleccionada() = 0 Then
             Exit Sub
         End If
-        With New frmAgregarInList
-            .IdLista1 = CStr(IdListaSeleccionada())
-            .NombreLista1 = NombreListaSeleccionada()
-            .Esnuevo1 = False
-            .ShowDialog()
-        End With
+        Using f As New frmAgregarInList
+            f.IdLista1 = CStr(IdListaSeleccionada())
+            f.NombreLista1 = NombreListaSeleccionada()
+            f.Esnuevo1 = False
+            f.ShowDialog()
+        End Using
     End Sub
 
     Private Sub btnAgregarItem_Click(sender As Object, e As EventArgs) Handles btnAgregarItem.Click
         If IdListaSeleccionada() = 0 Then
             Exit Sub
         End If
-        With New frmAgregarItemList
-            .IdLista1 = IdListaSeleccionada()
-            .NombreLista1 = NombreListaSeleccionada()
-            .EsNuevo1 = False
-            .ShowDialog()
-        End With
+        Using f As New frmAgregarItemList
+            f.IdLista1 = IdListaSeleccionada()
+            f.NombreLista1 = NombreListaSeleccionada()
+            f.EsNuevo1 = False
+            f.ShowDialog()
+        End Using
     End Sub
 
     Private Sub btnArticulos_Click(sender As Object, e As EventArgs) Handles btnArticulos.Click

@@ -24,6 +24,10 @@ Public Class frmImportarDatos
         End Set
     End Property
 
+    Private Sub frmImportarDatos_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Dispose()
+    End Sub
+
     Private Sub btnImportar_Click(sender As Object, e As EventArgs) Handles btnImportar.Click
         If OpenF.ShowDialog() = DialogResult.OK Then
             Try
