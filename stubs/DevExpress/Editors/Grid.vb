@@ -8,10 +8,9 @@ Namespace DevExpress.XtraGrid
 
         Private mainViewValue As Views.Base.BaseView
 
-        ''' <summary>Columns share the grid's width, on a white ground, with no row for new items.</summary>
+        ''' <summary>A white ground, with no row for new items.</summary>
         Public Sub New()
             AllowUserToAddRows = False
-            AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
             BackgroundColor = SystemColors.Window
         End Sub
 
@@ -40,6 +39,7 @@ Namespace DevExpress.XtraGrid
             Dim shown = view.Columns.Where(Function(gc) gc.Visible AndAlso Columns.Contains(gc.FieldName)).OrderBy(Function(gc) gc.VisibleIndex).ToList()
             For i = 0 To shown.Count - 1
                 Columns(shown(i).FieldName).DisplayIndex = i
+                Columns(shown(i).FieldName).Width = Math.Max(60, (ClientSize.Width - RowHeadersWidth - 20) \ shown.Count)
             Next
             ApplySort()
         End Sub
