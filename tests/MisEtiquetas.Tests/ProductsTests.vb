@@ -194,8 +194,11 @@ Friend Class Usuario
     End Sub
 
     Private Sub reloj_Tick(sender As Object, e As EventArgs) Handles reloj.Tick
-        Dim arriba = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+        Dim abiertas = Application.OpenForms.Cast(Of Form)()
+        Dim arriba = abiertas.LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
         If arriba Is Nothing OrElse arriba Is atendida Then Return
+        ' A window answered and closed stays Modal until its ShowDialog returns: the code after that call comes first.
+        If atendida IsNot Nothing AndAlso atendida.Modal AndAlso Not (atendida.Visible AndAlso abiertas.Contains(atendida)) Then Return
         atendida = arriba
         Dim texto = arriba.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         If texto IsNot Nothing Then Mensajes.Add(texto.GetValue(arriba))
