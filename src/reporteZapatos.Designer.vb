@@ -370,6 +370,7 @@ Partial Class reporteZapatos
         Me.DataAdapter = Me.ProductoslistaTableAdapter
         Me.DataMember = "productoslista"
         Me.DataSource = Me.ProductosDataSet1
+        Me.FilterString = "[IdLista] = ?parameter1"
         Me.Dpi = 254.0!
         Me.Margins = New DevExpress.Drawing.DXMargins(10.0!, 0.0!, 10.0!, 0.0!)
         Me.PageHeight = 2970

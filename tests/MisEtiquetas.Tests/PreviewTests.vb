@@ -4,7 +4,7 @@ Imports Mis_Etiquetas
 
 ''' <summary>
 ''' "Vista Previa" (frmVistaPrevia2) on a new productos.mdb in a temporary DataDirectory: the list
-''' "Almacén" holds three products, "Verdulería" and "Fiambrería" one each. Prices print in the
+''' "Almacén" (list 1) holds three products, and list 12 one. Prices print in the
 ''' shop's culture (es-AR).
 ''' </summary>
 Public Class PreviewTests
@@ -28,7 +28,9 @@ Public Class PreviewTests
             items.InsertArticulo("1", "779000100001" & i, Almacen(i), 1234.56D * (i + 1), 1000.5D, 900.25D, "", "", "", "",
                                  "Kg", "", Date.Today, "", Date.Today, "", "", "", "", "", "779000100001" & i, "", "", "", "")
         Next
-        items.InsertArticuloPrecioModificado("2", "7790001000099", "Lechuga de otra lista", 10D)
+        ' List 12 begins with list 1's id: only the rows of list 1 itself may print.
+        items.InsertArticulo("12", "7790001000099", "Lechuga de otra lista", 10D, "", "", "", "", "", "", "Kg", "", Date.Today, "",
+                             Date.Today, "", "", "", "", "", "7790001000099", "", "", "", "")
         form = New frmVistaPrevia2()
         form.Show()
         Application.DoEvents()
