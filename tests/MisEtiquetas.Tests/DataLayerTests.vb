@@ -4,23 +4,9 @@
 ''' its @names, frmGestionarArticulos' command builder) gets its tests with the forms' tests.
 ''' </summary>
 Public Class DataLayerTests
-    Implements IDisposable
+    Inherits BaseTemporal
 
-    Private ReadOnly folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "mis-etiquetas-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly data As New Global.Mis_Etiquetas.productosDataSet()
-
-    Public Sub New()
-        IO.Directory.CreateDirectory(folder)
-        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
-        Try
-            IO.Directory.Delete(folder, True)
-        Catch ex As IO.IOException
-        End Try
-    End Sub
 
     <Fact>
     Public Sub ANewDatabaseHasATemplateRowPerKey()

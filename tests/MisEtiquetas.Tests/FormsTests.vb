@@ -2,13 +2,10 @@ Imports Mis_Etiquetas
 
 ''' <summary>The forms open on a fresh database, and their editors and grid show and take its values.</summary>
 Public Class FormsTests
+    Inherits BaseTemporal
 
-    ''' <summary>Points |DataDirectory| at an empty folder and adds the given products (barcode, description, price) one
-    ''' after another.</summary>
-    Friend Shared Sub NuevaBase(ParamArray productos As Object()())
-        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        IO.Directory.CreateDirectory(dir)
-        AppDomain.CurrentDomain.SetData("DataDirectory", dir)
+    ''' <summary>Adds the given products (barcode, description, price) to the test's database one after another.</summary>
+    Friend Shared Sub AgregarProductos(ParamArray productos As Object()())
         Dim ds As New productosDataSet()
         For Each p In productos
             Dim row = ds.productos.NewRow()
@@ -28,7 +25,6 @@ Public Class FormsTests
     <InlineData(GetType(frmAgregarItemList))>
     <InlineData(GetType(frmPreciosAumentado))>
     Public Sub EachFormOpens(formType As Type)
-        NuevaBase()
         Using f As Form = Activator.CreateInstance(formType)
             f.Show()
             Application.DoEvents()
@@ -38,7 +34,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub TheProductsGridListsTheNewestFirst()
-        NuevaBase({"111", "Arroz", 10D}, {"222", "Fideos", 20D}, {"333", "Yerba", 30D})
+        AgregarProductos({"111", "Arroz", 10D}, {"222", "Fideos", 20D}, {"333", "Yerba", 30D})
         Using f As New frmGestionarArticulos()
             f.Show()
             Application.DoEvents()
@@ -49,7 +45,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub TheArticleFormShowsAndTakesTheProductsValues()
-        NuevaBase({"111", "Arroz", 10.5D})
+        AgregarProductos({"111", "Arroz", 10.5D})
         Dim productos As New productosDataSet.productosDataTable()
         Call New productosDataSetTableAdapters.productosTableAdapter().Fill(productos)
         Using f As New frmArticulo()
@@ -72,7 +68,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub LeavingTheBarcodeFillsTheProductAndItsPrice()
-        NuevaBase({"111", "Arroz", 10.5D})
+        AgregarProductos({"111", "Arroz", 10.5D})
         Using f As New frmAgregarInList()
             f.Show()
             Application.DoEvents()

@@ -2,13 +2,7 @@ Imports Mis_Etiquetas
 
 ''' <summary>The list jobs from the program's first window, each window it opens modally answered by a step of Usuario.</summary>
 Public Class ListasTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-    End Sub
+    Inherits BaseTemporal
 
     ''' <summary>Types into a box as a user does and leaves it.</summary>
     Private Shared Sub Escribir(control As Control, texto As String)
@@ -31,7 +25,7 @@ Public Class ListasTests
 
     <Fact>
     Public Sub AListIsCreatedRenamedAndFilledThroughBothAddForms()
-        FormsTests.NuevaBase({"111", "Arroz", 10.5D}, {"222", "Fideos", 20D})
+        FormsTests.AgregarProductos({"111", "Arroz", 10.5D}, {"222", "Fideos", 20D})
         Dim lista = Global.Mis_Etiquetas.My.MyProject.Forms.frmArmarListas
         lista.Show()
         Dim trasAgregar As String() = Nothing, codigoHallado As String = Nothing

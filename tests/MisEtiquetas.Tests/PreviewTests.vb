@@ -1,4 +1,3 @@
-Imports System.Globalization
 Imports DevExpress.XtraReports.UI
 Imports Mis_Etiquetas
 
@@ -8,17 +7,13 @@ Imports Mis_Etiquetas
 ''' shop's culture (es-AR).
 ''' </summary>
 Public Class PreviewTests
-    Implements IDisposable
+    Inherits BaseTemporal
 
-    Private ReadOnly folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "mis-etiquetas-" & Guid.NewGuid().ToString("N"))
-    Private ReadOnly culture As CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
     Private ReadOnly form As frmVistaPrevia2
     Private Shared ReadOnly Almacen As String() = {"Yerba mate 1 kg", "Azúcar 1 kg", "Aceite de girasol 900 ml"}
 
     Public Sub New()
-        IO.Directory.CreateDirectory(folder)
-        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
-        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("es-AR")
+        MyBase.New("es-AR")
         Dim listas As New productosDataSetTableAdapters.listasTableAdapter()
         Dim items As New productosDataSetTableAdapters.productoslistaTableAdapter()
         For Each nombre In {"Almacén", "Verdulería", "Fiambrería"}
@@ -36,27 +31,11 @@ Public Class PreviewTests
         Application.DoEvents()
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-        Threading.Thread.CurrentThread.CurrentCulture = culture
-        AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
-        Try
-            IO.Directory.Delete(folder, True)
-        Catch ex As IO.IOException
-        End Try
-    End Sub
-
     ''' <summary>Presses "Vista Previa", closing the notice it shows first, and returns the texts of the document shown.</summary>
     Private Function Preview(decimals As Boolean) As List(Of String)
         form.checkDecimal.Checked = decimals
         Dim before = form.DocumentViewer1.DocumentSource
-        Using closer As New Timer() With {.Interval = 50}
-            AddHandler closer.Tick, Sub()
-                                        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                            f.Close()
-                                        Next
-                                    End Sub
-            closer.Start()
+        Using New Usuario(Usuario.Aceptar)
             form.SimpleButton2.PerformClick()
         End Using
         Dim report As XtraReport = form.DocumentViewer1.DocumentSource

@@ -5,13 +5,7 @@ Imports Mis_Etiquetas
 ''' it), its buttons clicked, and each window it opens modally answered by a step of Usuario.
 ''' </summary>
 Public Class ProductsTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-    End Sub
+    Inherits BaseTemporal
 
     Private Shared Function Articulos() As frmGestionarArticulos
         Dim f = Global.Mis_Etiquetas.My.MyProject.Forms.frmGestionarArticulos
@@ -51,7 +45,6 @@ Public Class ProductsTests
 
     <Fact>
     Public Sub CreatesAProductWithItsImageAndRefusesItsBarcodeTwice()
-        FormsTests.NuevaBase()
         Dim imagen = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".png")
         IO.File.WriteAllBytes(imagen, {0})
         Dim f = Articulos()
@@ -74,7 +67,7 @@ Public Class ProductsTests
 
     <Fact>
     Public Sub SearchShowsTheProductOrOffersToCreateIt()
-        FormsTests.NuevaBase({"111", "Arroz", 10D}, {"222", "Fideos", 20D})
+        FormsTests.AgregarProductos({"111", "Arroz", 10D}, {"222", "Fideos", 20D})
         Dim f = Articulos()
         f.codbarrasfind.Text = "222"
         f.SimpleButton1.PerformClick()
@@ -93,7 +86,7 @@ Public Class ProductsTests
 
     <Fact>
     Public Sub DoubleClickingAProductEditsIt()
-        FormsTests.NuevaBase({"111", "Arroz", 10D}, {"222", "Fideos", 20D})
+        FormsTests.AgregarProductos({"111", "Arroz", 10D}, {"222", "Fideos", 20D})
         Dim f = Articulos()
         f.ProductosGridControl.CurrentCell = f.ProductosGridControl.Rows(1).Cells("descripcion")
         Using u As New Usuario(Cargar("111", "Arroz largo", 12D), Usuario.Aceptar)
@@ -106,7 +99,7 @@ Public Class ProductsTests
 
     <Fact>
     Public Sub DeletesOneProductThenAll()
-        FormsTests.NuevaBase({"111", "Arroz", 10D}, {"222", "Fideos", 20D}, {"333", "Yerba", 30D})
+        FormsTests.AgregarProductos({"111", "Arroz", 10D}, {"222", "Fideos", 20D}, {"333", "Yerba", 30D})
         Dim f = Articulos()
         f.ProductosGridControl.CurrentCell = f.ProductosGridControl.Rows(1).Cells("descripcion")
         Using New Usuario(Usuario.Si, Usuario.Aceptar)
@@ -122,7 +115,6 @@ Public Class ProductsTests
 
     <Fact>
     Public Sub ImportsTheProductsOfACsvFile()
-        FormsTests.NuevaBase()
         Dim csv = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".csv")
         IO.File.WriteAllText(csv, "codigo_de_barras,descripcion,precio" & vbLf & "111,Arroz,10" & vbLf & "222,""Fideos, 500 g"",20" & vbLf & "333,Yerba," & vbLf)
         Dim f = Articulos()
@@ -138,7 +130,7 @@ Public Class ProductsTests
     ''' raised products to frmPreciosAumentado, whose "Guardar e Imprimir" puts them in a new list.</summary>
     <Fact>
     Public Sub RaisedPricesSavedInTheGridMakeANewList()
-        FormsTests.NuevaBase({"111", "Arroz", 10D}, {"222", "Fideos", 20D}, {"333", "Yerba", 30D})
+        FormsTests.AgregarProductos({"111", "Arroz", 10D}, {"222", "Fideos", 20D}, {"333", "Yerba", 30D})
         Call New productosDataSetTableAdapters.listasTableAdapter().InsertarLista("Lácteos")
         Dim f = Articulos()
         Dim grilla = f.ProductosGridControl

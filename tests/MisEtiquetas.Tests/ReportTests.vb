@@ -9,33 +9,20 @@ Imports Mis_Etiquetas
 ''' report's own filter leaves out. Prices print in the shop's culture (es-AR).
 ''' </summary>
 Public Class ReportTests
-    Implements IDisposable
+    Inherits BaseTemporal
 
-    Private ReadOnly folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "mis-etiquetas-" & Guid.NewGuid().ToString("N"))
-    Private ReadOnly culture As CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
     Private Shared ReadOnly Products As String(,) = {
         {"7790001000017", "Yerba mate 1 kg", "1234.56", "$1.234,56", "$1.235"},
         {"7790001000024", "Azúcar 1 kg", "99.9", "$99,90", "$100"},
         {"7790001000031", "Aceite de girasol 900 ml", "2500", "$2.500,00", "$2.500"}}
 
     Public Sub New()
-        IO.Directory.CreateDirectory(folder)
-        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
-        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("es-AR")
+        MyBase.New("es-AR")
         Dim adapter As New Global.Mis_Etiquetas.productosDataSetTableAdapters.productoslistaTableAdapter()
         For i = 0 To Products.GetLength(0) - 1
             adapter.InsertArticuloPrecioModificado("1", Products(i, 0), Products(i, 1), Decimal.Parse(Products(i, 2), CultureInfo.InvariantCulture))
         Next
         adapter.InsertArticuloPrecioModificado("12", "7790001000048", "Producto de otra lista", 10D)
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Threading.Thread.CurrentThread.CurrentCulture = culture
-        AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
-        Try
-            IO.Directory.Delete(folder, True)
-        Catch ex As IO.IOException
-        End Try
     End Sub
 
     ''' <summary>The reports for list 1, their parameters set as frmVistaPrevia2 sets them.</summary>
