@@ -88,6 +88,7 @@ Public Class frmArticulo
                     MsgBox("Se agregó el artículo a la lista", MsgBoxStyle.Information, "OK")
                     'crea un nuevo registro
                     Me.ProductosBindingSource.AddNew()
+                    Me.ProductosBindingSource.MoveLast()
                 End If
                 Call frmGestionarArticulos.CargarDatos()
                 ' These controls are bound to the current row, which after AddNew is the new blank
@@ -161,6 +162,7 @@ Public Class frmArticulo
         If EsNuevo Then
             ' The new row gives the bound controls a record to edit.
             Me.ProductosBindingSource.AddNew()
+            Me.ProductosBindingSource.MoveLast()
         Else
             ' ClearBeforeFill is True, so this replaces the full list filled above with only the
             ' row for IdArticulo.

@@ -43,8 +43,11 @@ Public Class ProductsTests
                End Sub
     End Function
 
+    ''' <summary>With a product already saved, enters two new ones in a row in one frmArticulo, the first with an image,
+    ''' then the first one's barcode again.</summary>
     <Fact>
-    Public Sub CreatesAProductWithItsImageAndRefusesItsBarcodeTwice()
+    Public Sub CreatesProductsInARowAndRefusesABarcodeTwice()
+        FormsTests.AgregarProductos({"999", "Yerba Mate 1kg", 5D})
         Dim imagen = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".png")
         IO.File.WriteAllBytes(imagen, {0})
         Dim f = Articulos()
@@ -54,15 +57,15 @@ Public Class ProductsTests
                                End Sub,
                                Usuario.Elegir(imagen),
                                Cargar("111", "Arroz", 10.5D), Usuario.Aceptar,
+                               Cargar("222", "Sal fina 500g", 3D), Usuario.Aceptar,
                                Cargar("111", "Otro arroz", 9D), Usuario.Aceptar,
                                Sub(a) a.Close())
             f.SimpleButton3.PerformClick()
-            Assert.Equal({"Se agregó el artículo a la lista", "El Código ya existe!"}, u.Mensajes)
+            Assert.Equal({"Se agregó el artículo a la lista", "Se agregó el artículo a la lista", "El Código ya existe!"}, u.Mensajes)
         End Using
-        Assert.Equal({"Arroz"}, Mostrados(f))
-        Assert.Equal(1, Guardados().Rows.Count)
-        Assert.Equal(10.5D, Guardado(1)("precio"))
-        Assert.Equal(imagen, Guardado(1)("imagen"))
+        Assert.Equal({"Sal fina 500g", "Arroz", "Yerba Mate 1kg"}, Mostrados(f))
+        Assert.Equal({"999 Yerba Mate 1kg 5", "111 Arroz 10.5", "222 Sal fina 500g 3"}, Guardados().Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r("codigo_de_barras"), r("descripcion"), CDec(r("precio")).ToString(Globalization.CultureInfo.InvariantCulture))))
+        Assert.Equal(imagen, Guardado(2)("imagen"))
     End Sub
 
     <Fact>
