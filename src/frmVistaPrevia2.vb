@@ -8,6 +8,8 @@ Public Class frmVistaPrevia2
         Me.PlantillasTableAdapter.Fill(Me.ProductosDataSet.plantillas)
 
         Me.ListasTableAdapter.Fill(Me.ProductosDataSet.listas)
+        comboPlantilla.SelectedIndex = PlantillasBindingSource1.Position
+        comboLista.SelectedIndex = ListasBindingSource1.Position
     End Sub
 
     Private Sub txtBusquedaLista_TextChanged(sender As Object, e As EventArgs) Handles txtBusquedaLista.TextChanged

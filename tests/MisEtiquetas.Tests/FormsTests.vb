@@ -24,6 +24,7 @@ Public Class FormsTests
     <InlineData(GetType(frmAgregarInList))>
     <InlineData(GetType(frmAgregarItemList))>
     <InlineData(GetType(frmPreciosAumentado))>
+    <InlineData(GetType(frmVistaPrevia2))>
     Public Sub EachFormOpens(formType As Type)
         Using f As Form = Activator.CreateInstance(formType)
             f.Show()

@@ -46,9 +46,9 @@ Public Class PreviewTests
     <Fact>
     Public Sub EveryTemplateShowsTheChosenListWithAndWithoutCents()
         Assert.Equal(53, form.comboPlantilla.Items.Count)
-        form.comboLista.SelectedValue = 1
         For i = 0 To form.comboPlantilla.Items.Count - 1
-            form.comboPlantilla.SelectedIndex = i
+            ' The first press takes the list and template the window shows, as a user's would.
+            If i > 0 Then form.comboPlantilla.SelectedIndex = i
             Dim plantilla As String = form.comboPlantilla.SelectedValue
             For Each decimals In {False, True}
                 Dim texts = Preview(decimals)
