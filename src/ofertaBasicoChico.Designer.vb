@@ -361,7 +361,6 @@ Partial Class ofertaBasicoChico
         Me.ComponentStorage.AddRange(New System.ComponentModel.IComponent() {Me.sqlDataSource1})
         Me.DataMember = "productoslista"
         Me.DataSource = Me.sqlDataSource1
-        Me.FilterString = "[IdLista] = ?parameter1"
         Me.Dpi = 254.0!
         Me.Font = New DevExpress.Drawing.DXFont("Arial", 9.75!)
         Me.Margins = New DevExpress.Drawing.DXMargins(50.0!, 50.0!, 50.0!, 50.0!)

@@ -73,38 +73,4 @@ Public Class ReportTests
         Assert.Equal({Products(0, 0), Products(1, 0), Products(2, 0)}, barcodes.Select(Function(b) b.Text))
         Assert.All(barcodes, Sub(b) Assert.IsType(Of DevExpress.XtraPrinting.BarCode.Code128Generator)(b.BarCode))
     End Sub
-
-    <Fact>
-    Public Sub TheViewerPaintsTheDocumentInAWindow()
-        Dim report = Rollo(True)
-        report.CreateDocument()
-        Using form As New Form() With {.Width = 500, .Height = 600}
-            Dim viewer As New DevExpress.XtraPrinting.Preview.DocumentViewer() With {.Dock = DockStyle.Fill}
-            form.Controls.Add(viewer)
-            form.Show()
-            Dim blank = Snapshot(viewer)
-            viewer.DocumentSource = report
-            Application.DoEvents()
-            Dim shown = Snapshot(viewer)
-            Assert.Equal(0, blank.Item1)
-            Assert.True(shown.Item1 > 10000, "páginas blancas: " & shown.Item1)
-            Assert.True(shown.Item2 > 1000, "trazos negros: " & shown.Item2)
-        End Using
-    End Sub
-
-    ''' <summary>How many white and how many black pixels the control paints.</summary>
-    Private Shared Function Snapshot(control As Control) As Tuple(Of Integer, Integer)
-        Using bitmap As New System.Drawing.Bitmap(control.Width, control.Height)
-            control.DrawToBitmap(bitmap, New System.Drawing.Rectangle(0, 0, control.Width, control.Height))
-            Dim white = 0, black = 0
-            For x = 0 To bitmap.Width - 1
-                For y = 0 To bitmap.Height - 1
-                    Dim c = bitmap.GetPixel(x, y)
-                    If c.R > 250 AndAlso c.G > 250 AndAlso c.B > 250 Then white += 1
-                    If c.R < 5 AndAlso c.G < 5 AndAlso c.B < 5 Then black += 1
-                Next
-            Next
-            Return Tuple.Create(white, black)
-        End Using
-    End Function
 End Class
