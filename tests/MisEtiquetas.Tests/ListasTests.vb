@@ -32,7 +32,9 @@ Public Class ListasTests
         Using u As New Usuario(Nombrar("Lista 1"), Usuario.Aceptar, Nombrar("Lista Uno"), Usuario.Aceptar,
                                Sub(f As frmAgregarInList)
                                    Escribir(f.Codigo_de_barrasTextEdit, "111")
-                                   f.EtiquetaSpinEdit.Value = 2
+                                   f.EtiquetaSpinEdit.Focus()
+                                   f.EtiquetaSpinEdit.Controls.OfType(Of TextBox)().Single().Text = "2"
+                                   f.btnAgregar1.Focus()
                                    f.btnAgregar1.PerformClick()
                                    trasAgregar = Filas(lista)
                                    f.comboTipoArticulo.SelectedItem = "Fraccionados"

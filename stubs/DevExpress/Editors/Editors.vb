@@ -80,6 +80,12 @@ Namespace DevExpress.XtraEditors
             RaiseEvent EditValueChanged(Me, e)
         End Sub
 
+        ''' <summary>The typed number is the value once the editor is left: before its Leave handlers and the next control's Click.</summary>
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            ParseEditText()
+            MyBase.OnLeave(e)
+        End Sub
+
         ''' <summary>Shows the value as it is (12.5, 3), not rounded to DecimalPlaces.</summary>
         Protected Overrides Sub UpdateEditText()
             ChangingText = True
