@@ -139,7 +139,7 @@ Partial Class ReportOferta
         SelectQuery1.Columns.Add(Column8)
         SelectQuery1.Columns.Add(Column9)
         SelectQuery1.Columns.Add(Column19)
-        SelectQuery1.FilterString = "StartsWith([productoslista.IdLista], ?parameter1)"
+        SelectQuery1.FilterString = ""
         SelectQuery1.GroupFilterString = ""
         SelectQuery1.Name = "productoslista"
         QueryParameter1.Name = "parameter1"
