@@ -487,6 +487,7 @@ Partial Class frmAgregarInList
         Me.ProductosBindingNavigator.BindingSource = Me.ProductosBindingSource
         Me.ProductosBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.ProductosBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.ProductosBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.ProductosBindingNavigatorSaveItem})
         Me.ProductosBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.ProductosBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
         Me.ProductosBindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
