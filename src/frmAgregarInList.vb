@@ -43,8 +43,12 @@ Public Class frmAgregarInList
         ' this method works the same for all product types without knowing which panel is showing.
         If precioEspejoSpinEdit.Value <> 0 Then
 
-            ' Val returns 0 for empty or non-numeric text, and then the loop inserts no rows.
+            ' Val returns 0 for empty or non-numeric text, and a count under one adds nothing.
             Dim toda_iteracion As Integer = Val(txtCantidadEtiquetas.Text)
+            If toda_iteracion < 1 Then
+                MsgBox("Ingrese cantidad de etiquetas")
+                Exit Sub
+            End If
 
             ' Each requested label becomes its own row in the list, so a count of 3 inserts the
             ' same product three times.
@@ -117,6 +121,9 @@ Public Class frmAgregarInList
             With precioEspejoSpinEdit
                 .EditValue = Nothing
             End With
+            PrecioSpinEdit.EditValue = Nothing
+            PrecioSpinEdit1.EditValue = Nothing
+            PrecioSpinEdit2.EditValue = Nothing
 
             With txtCantidadEtiquetas
                 .Text = Nothing
@@ -152,8 +159,8 @@ Public Class frmAgregarInList
                 .Text = Nothing
             End With
 
-            ' The count goes back to one label, while the visible spin edits keep their old values
-            ' until they are changed or left.
+            ' The count goes back to one label, while the visible count spin edits keep their old
+            ' values until they are changed or left.
             txtCantidadEtiquetas.Text = 1
 
             ' The default instance of frmArmarListas is reloaded so it shows the new rows.
@@ -366,11 +373,10 @@ Public Class frmAgregarInList
             Dim descripcion As String = DescripcionTextEdit.Text
 
             Try
-                ' Any failure of the lookup is reported to the user as a description that was not
-                ' found.
+                ' Any failure of the lookup is reported to the user with its own message.
                 Me.ProductosTableAdapter.FillByDescripcion(Me.ProductosDataSet.productos, descripcion)
             Catch ex As Exception
-                MsgBox("No se encuentra esa descripción")
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
 
         End If

@@ -36,6 +36,11 @@ Public Class ListasTests
                                    f.EtiquetaSpinEdit.Controls.OfType(Of TextBox)().Single().Text = "2"
                                    f.btnAgregar1.Focus()
                                    f.btnAgregar1.PerformClick()
+                                   ' The same product again, its price as the box still shows it.
+                                   f.Codigo_de_barrasTextEdit.Focus()
+                                   f.Codigo_de_barrasTextEdit.Text = "111"
+                                   f.btnAgregar1.Focus()
+                                   f.btnAgregar1.PerformClick()
                                    trasAgregar = Filas(lista)
                                    f.comboTipoArticulo.SelectedItem = "Fraccionados"
                                    Escribir(f.DescripcionTextEdit, "Queso")
@@ -44,7 +49,7 @@ Public Class ListasTests
                                    f.SpinEdit3.Value = 1
                                    f.btnAgregar3.PerformClick()
                                    f.Close()
-                               End Sub, Usuario.Aceptar, Usuario.Aceptar,
+                               End Sub, Usuario.Aceptar, Usuario.Aceptar, Usuario.Aceptar,
                                Sub(f As frmAgregarItemList)
                                    Escribir(f.txtDescripcion, "Fideos")
                                    codigoHallado = f.Cod_barrasTextEdit.Text
@@ -58,11 +63,11 @@ Public Class ListasTests
             lista.btnEditarLista.PerformClick()
             Assert.Equal({"Lista Uno"}, lista.ProductosDataSet.listas.Rows.Cast(Of DataRow).Select(Function(r) r("NombreLista")))
             lista.btnAgregarProductos.PerformClick()
-            Assert.Equal({"Arroz 10.50", "Arroz 10.50"}, trasAgregar)
-            Assert.Equal({"Arroz 10.50", "Arroz 10.50", "Queso 150.00"}, Filas(lista))
+            Assert.Equal({"Arroz 10.50", "Arroz 10.50", "Arroz 10.50"}, trasAgregar)
+            Assert.Equal({"Arroz 10.50", "Arroz 10.50", "Arroz 10.50", "Queso 150.00"}, Filas(lista))
             lista.btnAgregarItem.PerformClick()
             Assert.Equal("222", codigoHallado)
-            Assert.Equal({"Arroz 10.50", "Arroz 10.50", "Queso 150.00", "Fideos 20.00"}, Filas(lista))
+            Assert.Equal({"Arroz 10.50", "Arroz 10.50", "Arroz 10.50", "Queso 150.00", "Fideos 20.00"}, Filas(lista))
             Assert.Equal("Ingrese Precio", u.Mensajes.Last())
         End Using
     End Sub
