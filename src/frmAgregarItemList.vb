@@ -63,8 +63,8 @@ Public Class frmAgregarItemList
             ' same values, so the copies are identical.
             For i = 1 To cantidad
                 codebarra = Cod_barrasTextEdit.Text
-                ' Stores the hidden DescripcionTextEdit, not txtDescripcion. Only
-                ' txtDescripcion_LostFocus copies one into the other.
+                ' Stores the hidden DescripcionTextEdit, not txtDescripcion. The barcode and
+                ' description lookups copy one into the other.
                 descripcionArticulo = DescripcionTextEdit.Text
                 precio = PrecioSpinEdit.Value
                 texto = Texto_especialTextEdit.Text
@@ -132,6 +132,7 @@ Public Class frmAgregarItemList
                 ' Tables(1).Rows(0). If nothing matches, Rows(0) throws before any field changes
                 ' and the Catch shows the message. If several rows match, only the first is used.
                 txtDescripcion.Text = ProductosDataSet.Tables(1).Rows(0).Item("descripcion").ToString
+                DescripcionTextEdit.Text = txtDescripcion.Text
                 ' The price text is converted to Decimal implicitly.
                 PrecioSpinEdit.Value = ProductosDataSet.Tables(1).Rows(0).Item("precio").ToString
 

@@ -54,10 +54,15 @@ Public Class ListasTests
                                    Escribir(f.txtDescripcion, "Fideos")
                                    codigoHallado = f.Cod_barrasTextEdit.Text
                                    f.SimpleButton1.PerformClick()
+                                   ' Found by its barcode, a product is added straight away.
+                                   f.Cod_barrasTextEdit.Focus()
+                                   f.Cod_barrasTextEdit.Text = "111"
+                                   f.SimpleButton1.Focus()
+                                   f.SimpleButton1.PerformClick()
                                    f.PrecioSpinEdit.Value = 0
                                    f.SimpleButton1.PerformClick()
                                    f.Close()
-                               End Sub, Usuario.Aceptar, Usuario.Aceptar)
+                               End Sub, Usuario.Aceptar, Usuario.Aceptar, Usuario.Aceptar)
             lista.btnNuevaLista.PerformClick()
             Assert.Equal("Lista 1", lista.ListasBindingSource.Current("NombreLista"))
             lista.btnEditarLista.PerformClick()
@@ -67,7 +72,7 @@ Public Class ListasTests
             Assert.Equal({"Arroz 10.50", "Arroz 10.50", "Arroz 10.50", "Queso 150.00"}, Filas(lista))
             lista.btnAgregarItem.PerformClick()
             Assert.Equal("222", codigoHallado)
-            Assert.Equal({"Arroz 10.50", "Arroz 10.50", "Arroz 10.50", "Queso 150.00", "Fideos 20.00"}, Filas(lista))
+            Assert.Equal({"Arroz 10.50", "Arroz 10.50", "Arroz 10.50", "Queso 150.00", "Fideos 20.00", "Arroz 10.50"}, Filas(lista))
             Assert.Equal("Ingrese Precio", u.Mensajes.Last())
         End Using
     End Sub
