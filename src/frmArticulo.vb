@@ -68,47 +68,52 @@ Public Class frmArticulo
 
             'se crea el data reader...
             Dim dr As OleDbDataReader = cmd.ExecuteReader()
+            Try
 
-            'si hay algún renglón que devolver...
-            If dr.Read Then
-                ' If the barcode already exists, nothing is saved. The connection is closed before
-                ' leaving.
-                MsgBox("El Código ya existe!")
-                con.Close()
-                Exit Sub
-            Else
-                ' Validate and EndEdit push pending control values into the bound row. Without
-                ' them, UpdateAll could miss the last field edited.
-                Me.Validate()
-                Me.ProductosBindingSource.EndEdit()
-                Me.TableAdapterManager.UpdateAll(Me.ProductosDataSet)
-                ' This branch only runs when EsNuevo is true, so every successful insert shows the
-                ' message and starts a blank row.
-                If EsNuevo1 Then
-                    MsgBox("Se agregó el artículo a la lista", MsgBoxStyle.Information, "OK")
-                    'crea un nuevo registro
-                    Me.ProductosBindingSource.AddNew()
-                    Me.ProductosBindingSource.MoveLast()
+                'si hay algún renglón que devolver...
+                If dr.Read Then
+                    ' If the barcode already exists, nothing is saved. The connection is closed before
+                    ' leaving.
+                    MsgBox("El Código ya existe!")
+                    con.Close()
+                    Exit Sub
+                Else
+                    ' Validate and EndEdit push pending control values into the bound row. Without
+                    ' them, UpdateAll could miss the last field edited.
+                    Me.Validate()
+                    Me.ProductosBindingSource.EndEdit()
+                    Me.TableAdapterManager.UpdateAll(Me.ProductosDataSet)
+                    ' This branch only runs when EsNuevo is true, so every successful insert shows the
+                    ' message and starts a blank row.
+                    If EsNuevo1 Then
+                        MsgBox("Se agregó el artículo a la lista", MsgBoxStyle.Information, "OK")
+                        'crea un nuevo registro
+                        Me.ProductosBindingSource.AddNew()
+                        Me.ProductosBindingSource.MoveLast()
+                    End If
+                    Call frmGestionarArticulos.CargarDatos()
+                    ' These controls are bound to the current row, which after AddNew is the new blank
+                    ' one.
+                    Codigo_de_barrasTextEdit.Text = Nothing
+                    DescripcionTextEdit.Text = Nothing
+                    PrecioSpinEdit.Value = 0
+                    Precio_x_unidadSpinEdit.Value = 0
+                    CodeTextEdit.Text = Nothing
+                    MarcaTextEdit.Text = Nothing
+                    ModeloTextEdit.Text = Nothing
+                    ColorTextEdit.Text = Nothing
+                    SizeTextEdit.Text = Nothing
+                    con.Close()
+
+
+                    ' Focus returns to the barcode so the next article can be entered right away.
+                    Codigo_de_barrasTextEdit.Focus()
+
                 End If
-                Call frmGestionarArticulos.CargarDatos()
-                ' These controls are bound to the current row, which after AddNew is the new blank
-                ' one.
-                Codigo_de_barrasTextEdit.Text = Nothing
-                DescripcionTextEdit.Text = Nothing
-                PrecioSpinEdit.Value = 0
-                Precio_x_unidadSpinEdit.Value = 0
-                CodeTextEdit.Text = Nothing
-                MarcaTextEdit.Text = Nothing
-                ModeloTextEdit.Text = Nothing
-                ColorTextEdit.Text = Nothing
-                SizeTextEdit.Text = Nothing
+            Finally
+                dr.Close()
                 con.Close()
-
-
-                ' Focus returns to the barcode so the next article can be entered right away.
-                Codigo_de_barrasTextEdit.Focus()
-
-            End If
+            End Try
         Else
 
             ' The edit path does no barcode lookup.
