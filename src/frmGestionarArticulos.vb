@@ -57,6 +57,7 @@ Public Class frmGestionarArticulos
             Try
                 ProductosTableAdapter.DeleteProducto(id)
                 MsgBox("El contacto se eliminó correctamente", vbInformation + vbOKOnly, "OK")
+                loadProductos()
                 CargarDatos()
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -89,7 +90,7 @@ Public Class frmGestionarArticulos
                 MsgBox("El artículo se eliminó correctamente")
                 loadProductos()
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
@@ -180,6 +181,7 @@ Public Class frmGestionarArticulos
         oleConnProductosAll.Open()
         adapterProductos = New OleDbDataAdapter(sqlProductosAll, oleConnProductosAll)
         adapterProductos.Fill(dtProductos)
+        oleConnProductosAll.Close()
 
         Me.ProductosGridControl.DataSource = dtProductos
 
@@ -197,6 +199,7 @@ Public Class frmGestionarArticulos
         adapterProductos = New OleDbDataAdapter(sqlProductosAll, oleConnProductosAll)
         adapterProductos.SelectCommand.Parameters.AddWithValue("@codigo_de_barras", codigoBarras)
         adapterProductos.Fill(dtProductos)
+        oleConnProductosAll.Close()
 
         Me.ProductosGridControl.DataSource = dtProductos
 
@@ -223,7 +226,9 @@ Public Class frmGestionarArticulos
             adapterProductos.Update(dtProductos)
             MessageBox.Show("Modificación guardada")
             If aumentados.Rows.Count > 0 Then
+                adapterProductos.SelectCommand.Connection.Open()
                 Dim maxLista = New OleDbCommand("SELECT MAX(IdLista) FROM listas", adapterProductos.SelectCommand.Connection).ExecuteScalar()
+                adapterProductos.SelectCommand.Connection.Close()
                 frmPreciosAumentado.idLista = If(IsDBNull(maxLista), 0, maxLista)
                 frmPreciosAumentado.dtPreciosAumentados = aumentados.DefaultView.ToTable(False, "codigo_de_barras", "descripcion", "precio")
                 frmPreciosAumentado.dtgvPreciosAumentado.DataSource = frmPreciosAumentado.dtPreciosAumentados
