@@ -12,6 +12,16 @@ Public Class frmPreciosAumentado
         Dim variantemporal As String = "Actualizacion mafiosa"
         Me.ListasBindingSource.EndEdit()
 
+        For f As Integer = 0 To Me.dtgvPreciosAumentado.RowCount - 2
+            For c As Integer = 0 To 2
+                If IsDBNull(Me.dtgvPreciosAumentado.Rows(f).Cells(c).Value) Then
+                    Me.SplashScreenManager1.CloseWaitForm()
+                    MessageBox.Show("Hay celdas vacías en la fila " & (f + 1).ToString())
+                    Exit Sub
+                End If
+            Next
+        Next
+
         Me.ListasTableAdapter.InsertarLista(variantemporal)
         ' RowCount includes the grid's blank new row, so one is subtracted.
         Dim numerodefilas As Integer = Me.dtgvPreciosAumentado.RowCount - 1
@@ -22,9 +32,13 @@ Public Class frmPreciosAumentado
         'se instancia la conexion y se genera
         Dim conn As OleDbConnection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\productos.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
         Dim query As String = "select * from productoslista"
-        conn.Open()
         adapter = New OleDbDataAdapter(query, conn)
-        adapter.Fill(dt)
+        Try
+            conn.Open()
+            adapter.Fill(dt)
+        Finally
+            conn.Close()
+        End Try
         Dim codigobarra As String
         Dim codigoantiguo As String
         Dim preciomodificado As Double
@@ -32,8 +46,7 @@ Public Class frmPreciosAumentado
         For i As Integer = 0 To numerodefilas - 1
             codigobarra = Me.dtgvPreciosAumentado.Rows(i).Cells(0).Value
             codigoantiguo = Me.dtgvPreciosAumentado.Rows(i).Cells(1).Value
-            ' An empty cell fails this conversion outside the Try, so that error is not caught
-            ' here.
+            ' Rows with empty cells are rejected before the list is created.
             preciomodificado = Me.dtgvPreciosAumentado.Rows(i).Cells(2).Value
             ' The new list's id is taken as idLista + 1, so idLista must hold the highest list id
             ' before InsertarLista runs; otherwise the prices go into another list.

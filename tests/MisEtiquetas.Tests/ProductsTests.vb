@@ -130,10 +130,11 @@ Public Class ProductsTests
     End Sub
 
     ''' <summary>Two prices and a description changed in the grid: "Guardar Cambios" saves the three and takes the two
-    ''' raised products to frmPreciosAumentado, whose "Guardar e Imprimir" puts them in a new list.</summary>
+    ''' raised products to frmPreciosAumentado, whose "Guardar e Imprimir" puts them in a new list once the one without a
+    ''' description has one.</summary>
     <Fact>
     Public Sub RaisedPricesSavedInTheGridMakeANewList()
-        FormsTests.AgregarProductos({"111", "Arroz", 10D}, {"222", "Fideos", 20D}, {"333", "Yerba", 30D})
+        FormsTests.AgregarProductos({"111", "Arroz", 10D}, {"222", "Fideos", 20D}, {"333", DBNull.Value, 30D})
         Call New productosDataSetTableAdapters.listasTableAdapter().InsertarLista("Lácteos")
         Dim f = Articulos()
         Dim grilla = f.ProductosGridControl
@@ -151,6 +152,20 @@ Public Class ProductsTests
 
         Dim aumentado = Global.Mis_Etiquetas.My.MyProject.Forms.frmPreciosAumentado
         Assert.True(aumentado.Visible)
+        ' Yerba has no description: the list is refused until one is typed in.
+        Using u As New Usuario(Usuario.Aceptar)
+            aumentado.cmdGuardarActualizado.PerformClick()
+            Assert.Equal({"Hay celdas vacías en la fila 2"}, u.Mensajes)
+        End Using
+        Dim listas As New productosDataSet.listasDataTable()
+        Call New productosDataSetTableAdapters.listasTableAdapter().Fill(listas)
+        Assert.Equal(1, listas.Rows.Count)
+        Dim precios = aumentado.dtgvPreciosAumentado
+        precios.Focus()
+        precios.CurrentCell = precios.Rows(1).Cells("descripcion")
+        precios.BeginEdit(True)
+        precios.EditingControl.Text = "Yerba"
+        precios.EndEdit()
         Using New Usuario(Usuario.Aceptar, Usuario.Aceptar)
             aumentado.cmdGuardarActualizado.PerformClick()
         End Using
