@@ -32,7 +32,7 @@ Public Class frmVistaPrevia2
     End Sub
 
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
-        MsgBox("Este Proceso podría tardar según la cantidad de etiquetas a crear, desea continuar?")
+        If MsgBox("Este Proceso podría tardar según la cantidad de etiquetas a crear, desea continuar?", MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then Exit Sub
 
         ' SelectedValue comes from the "observaciones1" column, because that is the combo's
         ' ValueMember, not the "nombrep" text the user sees. Every key tested below must match an

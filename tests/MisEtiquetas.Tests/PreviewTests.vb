@@ -31,11 +31,11 @@ Public Class PreviewTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>Presses "Vista Previa", closing the notice it shows first, and returns the texts of the document shown.</summary>
+    ''' <summary>Presses "Vista Previa", answering yes to the question it asks first, and returns the texts of the document shown.</summary>
     Private Function Preview(decimals As Boolean) As List(Of String)
         form.checkDecimal.Checked = decimals
         Dim before = form.DocumentViewer1.DocumentSource
-        Using New Usuario(Usuario.Aceptar)
+        Using New Usuario(Usuario.Si)
             form.SimpleButton2.PerformClick()
         End Using
         Dim report As XtraReport = form.DocumentViewer1.DocumentSource
@@ -46,6 +46,11 @@ Public Class PreviewTests
     <Fact>
     Public Sub EveryTemplateShowsTheChosenListWithAndWithoutCents()
         Assert.Equal(53, form.comboPlantilla.Items.Count)
+        ' Answering no to the question builds nothing.
+        Using New Usuario(Usuario.No)
+            form.SimpleButton2.PerformClick()
+        End Using
+        Assert.Null(form.DocumentViewer1.DocumentSource)
         For i = 0 To form.comboPlantilla.Items.Count - 1
             ' The first press takes the list and template the window shows, as a user's would.
             If i > 0 Then form.comboPlantilla.SelectedIndex = i

@@ -11,6 +11,7 @@ Friend Class Usuario
     Public ReadOnly Mensajes As New List(Of String)
 
     Public Shared ReadOnly Si As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Yes
+    Public Shared ReadOnly No As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.No
     Public Shared ReadOnly Aceptar As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
 
     ''' <summary>Types a path into Mono's file dialog and opens it.</summary>
