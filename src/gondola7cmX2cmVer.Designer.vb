@@ -106,8 +106,8 @@ Partial Class gondola7cmX2cmVer
     '
     Me.label2.Borders = DevExpress.XtraPrinting.BorderSide.None
     Me.label2.Dpi = 254.0!
-    Me.label2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatSt" & _
-            "ring('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )" & Global.Microsoft.VisualBasic.ChrW(10) & "")})
+    Me.label2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatSt" & _
+            "ring('{0:$#,0}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )" & Global.Microsoft.VisualBasic.ChrW(10) & "")})
     Me.label2.Font = New DevExpress.Drawing.DXFont("Times New Roman", 21.75!, DevExpress.Drawing.DXFontStyle.Bold, DevExpress.Drawing.DXGraphicsUnit.Point, New DevExpress.Drawing.DXFontAdditionalProperty() {New DevExpress.Drawing.DXFontAdditionalProperty("GdiCharSet", CType(0, Byte))})
     Me.label2.ForeColor = System.Drawing.Color.Black
     Me.label2.LocationFloat = New DevExpress.Utils.PointFloat(13.22917!, 82.69695!)
