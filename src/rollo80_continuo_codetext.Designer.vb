@@ -158,7 +158,7 @@ Partial Class rollo80_continuo_codetext
         Me.label3.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label3.Dpi = 254.0!
         Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & vbLf & "  ?decimal_param == true," & vbLf & "  FormatString('{0:$#," &
-                    "00.00}', [precio])," & vbLf & "  FormatString('{0:$#,00}', [precio])" & vbLf & "  )")})
+                    "0.00}', [precio])," & vbLf & "  FormatString('{0:$#,0}', [precio])" & vbLf & "  )")})
         Me.label3.Font = New DevExpress.Drawing.DXFont("Times New Roman", 28.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label3.LocationFloat = New DevExpress.Utils.PointFloat(24.99999!, 138.6699!)
         Me.label3.Name = "label3"
