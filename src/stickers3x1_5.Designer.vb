@@ -113,7 +113,7 @@ Partial Class stickers3x1_5
         SelectQuery1.Columns.Add(Column8)
         SelectQuery1.Columns.Add(Column9)
         SelectQuery1.Columns.Add(Column10)
-        SelectQuery1.FilterString = "StartsWith([productoslista.IdLista], ?parameter1)"
+        SelectQuery1.FilterString = ""
         SelectQuery1.GroupFilterString = ""
         SelectQuery1.Name = "productoslista"
         QueryParameter1.Name = "parameter1"
