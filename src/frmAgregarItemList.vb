@@ -56,9 +56,13 @@ Public Class frmAgregarItemList
         If PrecioSpinEdit.Value <> 0 Then
 
             ' Val reads the leading number and the Integer assignment rounds it. "3 copias" gives
-            ' 3 and "2.5" gives 2. Empty or non-numeric text gives 0, so no row is inserted, yet
-            ' the confirmation still appears.
+            ' 3 and "2.5" gives 2. Empty or non-numeric text gives 0, and a count under one adds
+            ' nothing.
             cantidad = Val(txtCantidad.Text)
+            If cantidad < 1 Then
+                MsgBox("Ingrese cantidad de etiquetas")
+                Exit Sub
+            End If
             ' One row is inserted per copy. The controls are re-read on each pass but hold the
             ' same values, so the copies are identical.
             For i = 1 To cantidad
