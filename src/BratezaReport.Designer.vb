@@ -106,7 +106,7 @@ Partial Class BratezaReport
         Me.label2.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label2.CanGrow = False
         Me.label2.Dpi = 254.0!
-        Me.label2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label2.Font = New DevExpress.Drawing.DXFont("Arial", 14.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label2.LocationFloat = New DevExpress.Utils.PointFloat(200.0!, 100.0!)
         Me.label2.Multiline = True
@@ -120,7 +120,7 @@ Partial Class BratezaReport
         Me.label3.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label3.CanGrow = False
         Me.label3.Dpi = 254.0!
-        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', [precio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label3.Font = New DevExpress.Drawing.DXFont("Arial", 14.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label3.LocationFloat = New DevExpress.Utils.PointFloat(200.0!, 195.0!)
         Me.label3.Multiline = True

@@ -175,8 +175,8 @@ Public Class Gondola2ConFecha
         Me.label3.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
         Me.label3.CanGrow = False
         Me.label3.Dpi = 254.0!
-        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  Fo" &
-                            "rmatString('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  Fo" &
+                            "rmatString('{0:$#,0}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label3.Font = New DevExpress.Drawing.DXFont("Times New Roman", 30.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label3.LocationFloat = New DevExpress.Utils.PointFloat(13.67364!, 84.8783!)
         Me.label3.Name = "label3"
@@ -187,7 +187,7 @@ Public Class Gondola2ConFecha
         Me.label3.StylePriority.UseTextAlignment = False
         Me.label3.Text = "label3"
         Me.label3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
-        Me.label3.TextFormatString = "{0:$#,00}"
+        Me.label3.TextFormatString = "{0:$#,0}"
         '
         'topMarginBand1
         '

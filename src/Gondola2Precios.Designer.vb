@@ -140,7 +140,7 @@ Partial Class Gondola2Precios
         Me.label3.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label3.Dpi = 254.0!
         Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$" &
-                    "#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+                    "#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label3.Font = New DevExpress.Drawing.DXFont("Times New Roman", 38.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.label3.LocationFloat = New DevExpress.Utils.PointFloat(11.03134!, 131.0208!)
@@ -152,14 +152,14 @@ Partial Class Gondola2Precios
         Me.label3.StylePriority.UseForeColor = False
         Me.label3.StylePriority.UseTextAlignment = False
         Me.label3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.label3.TextFormatString = "{0:$#,00}"
+        Me.label3.TextFormatString = "{0:$#,0}"
         '
         'label6
         '
         Me.label6.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label6.Dpi = 254.0!
         Me.label6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$" &
-                    "#,00.00}', [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+                    "#,0.00}', [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', [precio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label6.Font = New DevExpress.Drawing.DXFont("Times New Roman", 13.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label6.LocationFloat = New DevExpress.Utils.PointFloat(567.0299!, 289.0975!)
         Me.label6.Name = "label6"
@@ -167,7 +167,7 @@ Partial Class Gondola2Precios
         Me.label6.SizeF = New System.Drawing.SizeF(322.952!, 58.41998!)
         Me.label6.StylePriority.UseBorders = False
         Me.label6.StylePriority.UseFont = False
-        Me.label6.TextFormatString = "{0:$#,00}"
+        Me.label6.TextFormatString = "{0:$#,0}"
         '
         'label5
         '

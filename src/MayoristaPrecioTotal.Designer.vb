@@ -98,7 +98,7 @@ Partial Class MayoristaPrecioTotal
         Me.label3.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label3.CanGrow = False
         Me.label3.Dpi = 254.0!
-        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio3])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio3])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio3])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', [precio3])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label3.Font = New DevExpress.Drawing.DXFont("Times New Roman", 75.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label3.LocationFloat = New DevExpress.Utils.PointFloat(37.0!, 430.0!)
         Me.label3.Multiline = True
@@ -132,7 +132,7 @@ Partial Class MayoristaPrecioTotal
         Me.label5.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label5.CanGrow = False
         Me.label5.Dpi = 254.0!
-        Me.label5.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label5.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label5.Font = New DevExpress.Drawing.DXFont("Times New Roman", 45.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label5.LocationFloat = New DevExpress.Utils.PointFloat(937.0!, 900.0!)
         Me.label5.Multiline = True

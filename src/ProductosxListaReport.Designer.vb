@@ -141,7 +141,7 @@ Partial Class ProductosxListaReport
         '
         Me.label3.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label3.Dpi = 254.0!
-        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', " & _
+        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', " & _
             "[precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label3.Font = New DevExpress.Drawing.DXFont("Times New Roman", 20.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label3.LocationFloat = New DevExpress.Utils.PointFloat(24.99999!, 312.314!)
@@ -153,7 +153,7 @@ Partial Class ProductosxListaReport
         Me.label3.StylePriority.UseTextAlignment = False
         Me.label3.Text = "label3"
         Me.label3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.label3.TextFormatString = "{0:$#,00}"
+        Me.label3.TextFormatString = "{0:$#,0}"
         '
         'label2
         '

@@ -106,7 +106,7 @@ Partial Class TipoBalanza2Report
 		'
 		Me.label9.Borders = DevExpress.XtraPrinting.BorderSide.None
 		Me.label9.Dpi = 254.0!
-		Me.label9.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+		Me.label9.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', [precio])" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
 		Me.label9.Font = New DevExpress.Drawing.DXFont("Arial Narrow", 15.0!, DevExpress.Drawing.DXFontStyle.Bold)
 		Me.label9.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 262.1103!)
 		Me.label9.Name = "label9"
@@ -117,7 +117,7 @@ Partial Class TipoBalanza2Report
 		Me.label9.StylePriority.UseTextAlignment = False
 		Me.label9.Text = "label9"
 		Me.label9.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-		Me.label9.TextFormatString = "{0:$#,00}"
+		Me.label9.TextFormatString = "{0:$#,0}"
 		'
 		'sqlDataSource1
 		'

@@ -205,7 +205,7 @@ Partial Class TipoBalanzaReport1
         Me.label11.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label11.CanGrow = False
         Me.label11.Dpi = 254.0!
-        Me.label11.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label11.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label11.Font = New DevExpress.Drawing.DXFont("Arial Narrow", 15.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label11.LocationFloat = New DevExpress.Utils.PointFloat(14.0!, 280.0!)
         Me.label11.Multiline = True

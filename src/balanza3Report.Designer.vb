@@ -317,7 +317,7 @@ Partial Class balanza3Report
         '
         Me.label9.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label9.Dpi = 254.0!
-        Me.label9.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', " &
+        Me.label9.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', " &
                     "[precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label9.Font = New DevExpress.Drawing.DXFont("Arial Narrow", 14.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label9.LocationFloat = New DevExpress.Utils.PointFloat(13.43121!, 10.67889!)
@@ -329,7 +329,7 @@ Partial Class balanza3Report
         Me.label9.StylePriority.UseTextAlignment = False
         Me.label9.Text = "label9"
         Me.label9.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.label9.TextFormatString = "{0:$#,00}"
+        Me.label9.TextFormatString = "{0:$#,0}"
         '
         'label11
         '
@@ -394,7 +394,7 @@ Partial Class balanza3Report
         Me.label6.StylePriority.UseTextAlignment = False
         Me.label6.Text = "label6"
         Me.label6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.label6.TextFormatString = "{0:$#,00}"
+        Me.label6.TextFormatString = "{0:$#,0}"
         '
         'label13
         '

@@ -136,8 +136,8 @@ Partial Class cartela2preciosimagen
         '
         Me.label6.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label6.Dpi = 254.0!
-        Me.label6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatS" &
-            "tring('{0:$#,00}', [precio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatS" &
+            "tring('{0:$#,0}', [precio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label6.Font = New DevExpress.Drawing.DXFont("Times New Roman", 40.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label6.LocationFloat = New DevExpress.Utils.PointFloat(37.49995!, 963.6092!)
         Me.label6.Name = "label6"
@@ -147,7 +147,7 @@ Partial Class cartela2preciosimagen
         Me.label6.StylePriority.UseFont = False
         Me.label6.StylePriority.UseTextAlignment = False
         Me.label6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.label6.TextFormatString = "{0:$#,00}"
+        Me.label6.TextFormatString = "{0:$#,0}"
         '
         'label5
         '
@@ -168,8 +168,8 @@ Partial Class cartela2preciosimagen
         '
         Me.label3.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label3.Dpi = 254.0!
-        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  Format" &
-            "String('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  Format" &
+            "String('{0:$#,0}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label3.Font = New DevExpress.Drawing.DXFont("Times New Roman", 70.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.label3.LocationFloat = New DevExpress.Utils.PointFloat(37.49997!, 430.7535!)
@@ -181,7 +181,7 @@ Partial Class cartela2preciosimagen
         Me.label3.StylePriority.UseForeColor = False
         Me.label3.StylePriority.UseTextAlignment = False
         Me.label3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.label3.TextFormatString = "{0:$#,00}"
+        Me.label3.TextFormatString = "{0:$#,0}"
         '
         'label2
         '

@@ -135,8 +135,8 @@ Partial Class cartela4dosprecios
         '
         Me.label6.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label6.Dpi = 254.0!
-        Me.label6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  Forma" & _
-            "tString('{0:$#,00}', [precio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  Forma" & _
+            "tString('{0:$#,0}', [precio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label6.Font = New DevExpress.Drawing.DXFont("Times New Roman", 35.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label6.LocationFloat = New DevExpress.Utils.PointFloat(1156.198!, 1028.873!)
         Me.label6.Name = "label6"
@@ -144,7 +144,7 @@ Partial Class cartela4dosprecios
         Me.label6.SizeF = New System.Drawing.SizeF(681.4998!, 148.3781!)
         Me.label6.StylePriority.UseBorders = False
         Me.label6.StylePriority.UseFont = False
-        Me.label6.TextFormatString = "{0:$#,00}"
+        Me.label6.TextFormatString = "{0:$#,0}"
         '
         'label5
         '
@@ -165,8 +165,8 @@ Partial Class cartela4dosprecios
         '
         Me.label3.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label3.Dpi = 254.0!
-        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString(" & _
-            "'{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString(" & _
+            "'{0:$#,0}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label3.Font = New DevExpress.Drawing.DXFont("Times New Roman", 100.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.label3.LocationFloat = New DevExpress.Utils.PointFloat(24.99999!, 434.0225!)
@@ -178,7 +178,7 @@ Partial Class cartela4dosprecios
         Me.label3.StylePriority.UseForeColor = False
         Me.label3.StylePriority.UseTextAlignment = False
         Me.label3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.label3.TextFormatString = "{0:$#,00}"
+        Me.label3.TextFormatString = "{0:$#,0}"
         '
         'label2
         '

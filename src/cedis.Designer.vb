@@ -124,7 +124,7 @@ Partial Class cedis
         '
         Me.label3.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label3.Dpi = 254.0!
-        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString(" & Global.Microsoft.VisualBasic.ChrW(39) & "{0:$#,00.00}" & Global.Microsoft.VisualBasic.ChrW(39) & ", [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString(" & Global.Microsoft.VisualBasic.ChrW(39) & "{0:$#,00}" & Global.Microsoft.VisualBasic.ChrW(39) & ", [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString(" & Global.Microsoft.VisualBasic.ChrW(39) & "{0:$#,0.00}" & Global.Microsoft.VisualBasic.ChrW(39) & ", [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString(" & Global.Microsoft.VisualBasic.ChrW(39) & "{0:$#,0}" & Global.Microsoft.VisualBasic.ChrW(39) & ", [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label3.Font = New DevExpress.Drawing.DXFont("Times New Roman", 25.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label3.LocationFloat = New DevExpress.Utils.PointFloat(12.21165!, 167.5993!)
         Me.label3.Name = "label3"
@@ -135,7 +135,7 @@ Partial Class cedis
         Me.label3.StylePriority.UseTextAlignment = False
         Me.label3.Text = "label3"
         Me.label3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.label3.TextFormatString = "{0:$#,00}"
+        Me.label3.TextFormatString = "{0:$#,0}"
         '
         'panel3
         '
@@ -165,7 +165,7 @@ Partial Class cedis
         '
         Me.label4.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label4.Dpi = 254.0!
-        Me.label4.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString(" & Global.Microsoft.VisualBasic.ChrW(39) & "{0:$#,00.00}" & Global.Microsoft.VisualBasic.ChrW(39) & ", [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString(" & Global.Microsoft.VisualBasic.ChrW(39) & "{0:$#,00}" & Global.Microsoft.VisualBasic.ChrW(39) & ", [precio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label4.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString(" & Global.Microsoft.VisualBasic.ChrW(39) & "{0:$#,0.00}" & Global.Microsoft.VisualBasic.ChrW(39) & ", [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString(" & Global.Microsoft.VisualBasic.ChrW(39) & "{0:$#,0}" & Global.Microsoft.VisualBasic.ChrW(39) & ", [precio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label4.Font = New DevExpress.Drawing.DXFont("Times New Roman", 25.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label4.LocationFloat = New DevExpress.Utils.PointFloat(12.17798!, 167.5993!)
         Me.label4.Name = "label4"
@@ -176,7 +176,7 @@ Partial Class cedis
         Me.label4.StylePriority.UseTextAlignment = False
         Me.label4.Text = "label4"
         Me.label4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.label4.TextFormatString = "{0:$#,00}"
+        Me.label4.TextFormatString = "{0:$#,0}"
         '
         'label7
         '

@@ -140,7 +140,7 @@ Public Class cybevo
         Me.label5.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label5.CanGrow = False
         Me.label5.Dpi = 254.0!
-        Me.label5.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [p" &
+        Me.label5.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', [p" &
                         "recio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label5.Font = New DevExpress.Drawing.DXFont("Arial", 25.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label5.LocationFloat = New DevExpress.Utils.PointFloat(508.5418!, 154.0!)
@@ -160,7 +160,7 @@ Public Class cybevo
         Me.label4.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label4.CanGrow = False
         Me.label4.Dpi = 254.0!
-        Me.label4.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio" &
+        Me.label4.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', [precio" &
                         "])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label4.Font = New DevExpress.Drawing.DXFont("Arial", 25.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label4.LocationFloat = New DevExpress.Utils.PointFloat(25.00001!, 154.0!)

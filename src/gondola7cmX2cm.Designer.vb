@@ -241,7 +241,7 @@ Partial Class gondola7cmX2cm
         '
         Me.label2.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label2.Dpi = 254.0!
-        Me.label2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', " & _
+        Me.label2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', " & _
                     "[precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label2.Font = New DevExpress.Drawing.DXFont("Times New Roman", 20.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label2.ForeColor = System.Drawing.Color.Black
@@ -255,7 +255,7 @@ Partial Class gondola7cmX2cm
         Me.label2.StylePriority.UseTextAlignment = False
         Me.label2.Text = "label2"
         Me.label2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.label2.TextFormatString = "{0:$#,00}"
+        Me.label2.TextFormatString = "{0:$#,0}"
         '
         'label1
         '

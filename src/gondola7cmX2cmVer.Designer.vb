@@ -120,7 +120,7 @@ Partial Class gondola7cmX2cmVer
     Me.label2.StylePriority.UseTextAlignment = False
     Me.label2.Text = "label2"
     Me.label2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-    Me.label2.TextFormatString = "{0:$#,00}"
+    Me.label2.TextFormatString = "{0:$#,0}"
     '
     'label1
     '

@@ -108,7 +108,7 @@ Partial Class husar80CodPrecio
         '
         Me.label1.Dpi = 254.0!
         Me.label1.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatStr" &
-                        "ing('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+                        "ing('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', [precio])" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label1.Font = New DevExpress.Drawing.DXFont("Arial", 12.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label1.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 111.58!)
         Me.label1.Name = "label1"
@@ -118,7 +118,7 @@ Partial Class husar80CodPrecio
         Me.label1.StylePriority.UseTextAlignment = False
         Me.label1.Text = "label1"
         Me.label1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.label1.TextFormatString = "{0:$#,00}"
+        Me.label1.TextFormatString = "{0:$#,0}"
         '
         'barCode1
         '

@@ -184,8 +184,8 @@ Partial Class mayoristacartela4
         '
         Me.label8.BorderWidth = 0.0!
         Me.label8.Dpi = 254.0!
-        Me.label8.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('" &
-            "{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label8.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('" &
+            "{0:$#,0}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label8.Font = New DevExpress.Drawing.DXFont("Times New Roman", 37.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label8.LocationFloat = New DevExpress.Utils.PointFloat(1057.438!, 971.1859!)
         Me.label8.Multiline = True
@@ -202,8 +202,8 @@ Partial Class mayoristacartela4
         '
         Me.label7.BorderWidth = 0.0!
         Me.label7.Dpi = 254.0!
-        Me.label7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio3])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString(" &
-            "'{0:$#,00}', [precio3])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label7.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio3])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString(" &
+            "'{0:$#,0}', [precio3])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label7.Font = New DevExpress.Drawing.DXFont("Times New Roman", 72.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label7.LocationFloat = New DevExpress.Utils.PointFloat(50.58331!, 363.8782!)
         Me.label7.Multiline = True
@@ -219,8 +219,8 @@ Partial Class mayoristacartela4
         '
         Me.label6.BorderWidth = 0.0!
         Me.label6.Dpi = 254.0!
-        Me.label6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString(" &
-            "'{0:$#,00}', [precio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label6.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio2])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString(" &
+            "'{0:$#,0}', [precio2])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label6.Font = New DevExpress.Drawing.DXFont("Times New Roman", 52.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label6.LocationFloat = New DevExpress.Utils.PointFloat(13.54173!, 942.0817!)
         Me.label6.Multiline = True

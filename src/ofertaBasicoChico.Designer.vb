@@ -136,7 +136,7 @@ Partial Class ofertaBasicoChico
         '
         Me.label2.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label2.Dpi = 254.0!
-        Me.label2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label2.Font = New DevExpress.Drawing.DXFont("Arial Black", 30.0!)
         Me.label2.LocationFloat = New DevExpress.Utils.PointFloat(135.2083!, 336.3974!)
         Me.label2.Multiline = True
@@ -148,7 +148,7 @@ Partial Class ofertaBasicoChico
         Me.label2.StylePriority.UseTextAlignment = False
         Me.label2.Text = "label2"
         Me.label2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.label2.TextFormatString = "{0:$#,00}"
+        Me.label2.TextFormatString = "{0:$#,0}"
         '
         'label1
         '

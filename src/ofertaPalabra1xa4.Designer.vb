@@ -130,7 +130,7 @@ Partial Class ofertaPalabra1xa4
         '
         Me.label2.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label2.Dpi = 254.0!
-        Me.label2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label2.Font = New DevExpress.Drawing.DXFont("Arial Black", 67.0!, DevExpress.Drawing.DXFontStyle.Bold)
         Me.label2.LocationFloat = New DevExpress.Utils.PointFloat(593.208!, 1077.502!)
         Me.label2.Multiline = True
@@ -142,7 +142,7 @@ Partial Class ofertaPalabra1xa4
         Me.label2.StylePriority.UseTextAlignment = False
         Me.label2.Text = "label2"
         Me.label2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.label2.TextFormatString = "{0:$#,00}"
+        Me.label2.TextFormatString = "{0:$#,0}"
         '
         'label1
         '

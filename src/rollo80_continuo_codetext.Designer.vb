@@ -169,7 +169,7 @@ Partial Class rollo80_continuo_codetext
         Me.label3.StylePriority.UseTextAlignment = False
         Me.label3.Text = "label3"
         Me.label3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.label3.TextFormatString = "{0:$#,00}"
+        Me.label3.TextFormatString = "{0:$#,0}"
         '
         'label2
         '

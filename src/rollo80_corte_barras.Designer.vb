@@ -167,7 +167,7 @@ Partial Class rollo80_corte_barras
         Me.label3.StylePriority.UseTextAlignment = False
         Me.label3.Text = "label3"
         Me.label3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
-        Me.label3.TextFormatString = "{0:$#,00}"
+        Me.label3.TextFormatString = "{0:$#,0}"
         '
         'label2
         '

@@ -152,8 +152,8 @@ Partial Class stickers3x1_5
         '
         Me.label1.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.label1.Dpi = 254.0!
-        Me.label1.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,00.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatS" &
-                    "tring('{0:$#,00}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
+        Me.label1.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "Iif (" & Global.Microsoft.VisualBasic.ChrW(10) & "  ?decimal_param == true," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatString('{0:$#,0.00}', [precio])," & Global.Microsoft.VisualBasic.ChrW(10) & "  FormatS" &
+                    "tring('{0:$#,0}', [precio])" & Global.Microsoft.VisualBasic.ChrW(10) & "  )")})
         Me.label1.Font = New DevExpress.Drawing.DXFont("Times New Roman", 9.75!, DevExpress.Drawing.DXFontStyle.Bold, DevExpress.Drawing.DXGraphicsUnit.Point, New DevExpress.Drawing.DXFontAdditionalProperty() {New DevExpress.Drawing.DXFontAdditionalProperty("GdiCharSet", CType(0, Byte))})
         Me.label1.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 99.5175!)
         Me.label1.Name = "label1"
@@ -163,7 +163,7 @@ Partial Class stickers3x1_5
         Me.label1.StylePriority.UseFont = False
         Me.label1.StylePriority.UseTextAlignment = False
         Me.label1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.label1.TextFormatString = "{0:$#,00}"
+        Me.label1.TextFormatString = "{0:$#,0}"
         '
         'barCode1
         '
