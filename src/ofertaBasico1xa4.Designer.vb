@@ -44,7 +44,7 @@ Partial Class ofertaBasico1xa4
         '
         Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.panel1})
         Me.Detail.Dpi = 254.0!
-        Me.Detail.HeightF = 1910.0!
+        Me.Detail.HeightF = 1900.0!
         Me.Detail.Name = "Detail"
         '
         'TopMargin

@@ -101,7 +101,7 @@ Partial Class rollo80_corte_codetext
         '
         Me.detailBand1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.panel1})
         Me.detailBand1.Dpi = 254.0!
-        Me.detailBand1.HeightF = 419.7405!
+        Me.detailBand1.HeightF = 402.0!
         Me.detailBand1.MultiColumn.ColumnWidth = 800.0!
         Me.detailBand1.MultiColumn.Layout = DevExpress.XtraPrinting.ColumnLayout.AcrossThenDown
         Me.detailBand1.MultiColumn.Mode = DevExpress.XtraReports.UI.MultiColumnMode.UseColumnWidth
