@@ -136,7 +136,7 @@ Partial Class ReportNombrePrecioCodigo
         SelectQuery1.Columns.Add(Column18)
         SelectQuery1.Columns.Add(Column19)
         SelectQuery1.Columns.Add(Column20)
-        SelectQuery1.FilterString = "StartsWith([productoslista.IdLista], ?parameter1)"
+        SelectQuery1.FilterString = ""
         SelectQuery1.GroupFilterString = ""
         SelectQuery1.Name = "productoslista"
         QueryParameter1.Name = "parameter1"
